@@ -1,0 +1,290 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ListadoImpresaC
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle7 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle8 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ListadoImpresaC))
+        Me.PictureBox13 = New System.Windows.Forms.PictureBox()
+        Me.Empresa = New System.Windows.Forms.GroupBox()
+        Me.Txtnombre = New System.Windows.Forms.ComboBox()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.fechafintext = New System.Windows.Forms.DateTimePicker()
+        Me.fechainitext = New System.Windows.Forms.DateTimePicker()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.FACTURA = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FECHA = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TOTAL = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CANTIDAD = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CUENTA = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RAZON = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.RFC = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ESTATUS = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        CType(Me.PictureBox13, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Empresa.SuspendLayout()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PictureBox13
+        '
+        Me.PictureBox13.Image = My.Resources.Resources.antorcha
+        Me.PictureBox13.Location = New System.Drawing.Point(78, 21)
+        Me.PictureBox13.Name = "PictureBox13"
+        Me.PictureBox13.Size = New System.Drawing.Size(222, 123)
+        Me.PictureBox13.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox13.TabIndex = 32
+        Me.PictureBox13.TabStop = False
+        '
+        'Empresa
+        '
+        Me.Empresa.Controls.Add(Me.Txtnombre)
+        Me.Empresa.Controls.Add(Me.Button2)
+        Me.Empresa.Controls.Add(Me.Label3)
+        Me.Empresa.Controls.Add(Me.Label2)
+        Me.Empresa.Controls.Add(Me.fechafintext)
+        Me.Empresa.Controls.Add(Me.fechainitext)
+        Me.Empresa.Controls.Add(Me.Button1)
+        Me.Empresa.Controls.Add(Me.Label1)
+        Me.Empresa.Location = New System.Drawing.Point(403, 30)
+        Me.Empresa.Name = "Empresa"
+        Me.Empresa.Size = New System.Drawing.Size(559, 114)
+        Me.Empresa.TabIndex = 31
+        Me.Empresa.TabStop = False
+        Me.Empresa.Text = "Empresa"
+        '
+        'Txtnombre
+        '
+        Me.Txtnombre.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.Txtnombre.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.Txtnombre.FormattingEnabled = True
+        Me.Txtnombre.Location = New System.Drawing.Point(84, 24)
+        Me.Txtnombre.Name = "Txtnombre"
+        Me.Txtnombre.Size = New System.Drawing.Size(365, 21)
+        Me.Txtnombre.TabIndex = 10
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(466, 59)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(75, 23)
+        Me.Button2.TabIndex = 8
+        Me.Button2.Text = "Seleccionar"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(236, 62)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(59, 13)
+        Me.Label3.TabIndex = 7
+        Me.Label3.Text = "Fecha final"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(12, 62)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(66, 13)
+        Me.Label2.TabIndex = 6
+        Me.Label2.Text = "Fecha inicial"
+        '
+        'fechafintext
+        '
+        Me.fechafintext.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.fechafintext.Location = New System.Drawing.Point(301, 58)
+        Me.fechafintext.Name = "fechafintext"
+        Me.fechafintext.Size = New System.Drawing.Size(148, 20)
+        Me.fechafintext.TabIndex = 5
+        '
+        'fechainitext
+        '
+        Me.fechainitext.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.fechainitext.Location = New System.Drawing.Point(84, 57)
+        Me.fechainitext.Name = "fechainitext"
+        Me.fechainitext.Size = New System.Drawing.Size(135, 20)
+        Me.fechainitext.TabIndex = 4
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(466, 24)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(75, 23)
+        Me.Button1.TabIndex = 3
+        Me.Button1.Text = "Buscar"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(12, 27)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(59, 13)
+        Me.Label1.TabIndex = 2
+        Me.Label1.Text = "EMPRESA"
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.FACTURA, Me.FECHA, Me.TOTAL, Me.CANTIDAD, Me.CUENTA, Me.RAZON, Me.RFC, Me.ESTATUS})
+        Me.DataGridView1.Location = New System.Drawing.Point(22, 159)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.Size = New System.Drawing.Size(1041, 351)
+        Me.DataGridView1.TabIndex = 30
+        '
+        'FACTURA
+        '
+        Me.FACTURA.DataPropertyName = "idcuota"
+        DataGridViewCellStyle1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.FACTURA.DefaultCellStyle = DataGridViewCellStyle1
+        Me.FACTURA.HeaderText = "N° FACTURA"
+        Me.FACTURA.Name = "FACTURA"
+        Me.FACTURA.ReadOnly = True
+        '
+        'FECHA
+        '
+        Me.FECHA.DataPropertyName = "fechac"
+        DataGridViewCellStyle2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.FECHA.DefaultCellStyle = DataGridViewCellStyle2
+        Me.FECHA.HeaderText = "FECHA DE EMISION"
+        Me.FECHA.Name = "FECHA"
+        Me.FECHA.ReadOnly = True
+        '
+        'TOTAL
+        '
+        Me.TOTAL.DataPropertyName = "totalc"
+        DataGridViewCellStyle3.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle3.Format = "C2"
+        DataGridViewCellStyle3.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.TOTAL.DefaultCellStyle = DataGridViewCellStyle3
+        Me.TOTAL.HeaderText = "TOTAL FACTURA"
+        Me.TOTAL.Name = "TOTAL"
+        Me.TOTAL.ReadOnly = True
+        '
+        'CANTIDAD
+        '
+        Me.CANTIDAD.DataPropertyName = "cantidadletrac"
+        DataGridViewCellStyle4.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle4.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.CANTIDAD.DefaultCellStyle = DataGridViewCellStyle4
+        Me.CANTIDAD.HeaderText = "CANTIDAD LETRAS"
+        Me.CANTIDAD.Name = "CANTIDAD"
+        Me.CANTIDAD.ReadOnly = True
+        Me.CANTIDAD.Width = 150
+        '
+        'CUENTA
+        '
+        Me.CUENTA.DataPropertyName = "cuentacrocc"
+        DataGridViewCellStyle5.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle5.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.CUENTA.DefaultCellStyle = DataGridViewCellStyle5
+        Me.CUENTA.HeaderText = "CUENTA LOCAL"
+        Me.CUENTA.Name = "CUENTA"
+        Me.CUENTA.ReadOnly = True
+        '
+        'RAZON
+        '
+        Me.RAZON.DataPropertyName = "razonsem"
+        DataGridViewCellStyle6.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle6.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.RAZON.DefaultCellStyle = DataGridViewCellStyle6
+        Me.RAZON.HeaderText = "RAZON SOCIAL DE LA EMPRESA"
+        Me.RAZON.Name = "RAZON"
+        Me.RAZON.ReadOnly = True
+        Me.RAZON.Width = 235
+        '
+        'RFC
+        '
+        Me.RFC.DataPropertyName = "rfc"
+        DataGridViewCellStyle7.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle7.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.RFC.DefaultCellStyle = DataGridViewCellStyle7
+        Me.RFC.HeaderText = "RFC"
+        Me.RFC.Name = "RFC"
+        Me.RFC.ReadOnly = True
+        '
+        'ESTATUS
+        '
+        Me.ESTATUS.DataPropertyName = "nomstatus"
+        DataGridViewCellStyle8.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle8.SelectionBackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.ESTATUS.DefaultCellStyle = DataGridViewCellStyle8
+        Me.ESTATUS.HeaderText = "ESTATUS"
+        Me.ESTATUS.Name = "ESTATUS"
+        Me.ESTATUS.ReadOnly = True
+        '
+        'ListadoImpresaC
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.ClientSize = New System.Drawing.Size(1078, 522)
+        Me.Controls.Add(Me.PictureBox13)
+        Me.Controls.Add(Me.Empresa)
+        Me.Controls.Add(Me.DataGridView1)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "ListadoImpresaC"
+        Me.Text = "Listado Cuota"
+        CType(Me.PictureBox13, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Empresa.ResumeLayout(False)
+        Me.Empresa.PerformLayout()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents PictureBox13 As PictureBox
+    Friend WithEvents Empresa As GroupBox
+    Friend WithEvents Txtnombre As ComboBox
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents fechafintext As DateTimePicker
+    Friend WithEvents fechainitext As DateTimePicker
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Label1 As Label
+    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents FACTURA As DataGridViewTextBoxColumn
+    Friend WithEvents FECHA As DataGridViewTextBoxColumn
+    Friend WithEvents TOTAL As DataGridViewTextBoxColumn
+    Friend WithEvents CANTIDAD As DataGridViewTextBoxColumn
+    Friend WithEvents CUENTA As DataGridViewTextBoxColumn
+    Friend WithEvents RAZON As DataGridViewTextBoxColumn
+    Friend WithEvents RFC As DataGridViewTextBoxColumn
+    Friend WithEvents ESTATUS As DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Form without code; its designer part only sets size and title.
+''' </summary>
+Friend Class reportefac
+
+End Class

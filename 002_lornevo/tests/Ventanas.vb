@@ -1,0 +1,46 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+
+''' <summary>
+''' Helpers of the window tests: the program's connection string, message boxes closed and read
+''' while an action runs, and values read straight from the database.
+''' </summary>
+Friend Module Ventanas
+    Public Const Conexion As String = "Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True"
+
+    ''' <summary>Runs accion, closes each message box that it shows and returns their texts.</summary>
+    Public Function Mensajes(accion As Action) As List(Of String)
+        Dim textos As New List(Of String)
+        Using reloj As New Timer With {.Interval = 20}
+            AddHandler reloj.Tick,
+                Sub()
+                    For Each ventana As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        If ventana.GetType().Name = "MessageBoxForm" Then
+                            textos.Add(CStr(ventana.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(ventana)))
+                            ventana.Close()
+                        End If
+                    Next
+                End Sub
+            reloj.Start()
+            accion()
+        End Using
+        Return textos
+    End Function
+
+    ''' <summary>The rows of a query, with its parameters given as name, value, name, value...</summary>
+    Public Function Filas(sql As String, ParamArray parametros() As Object) As DataRowCollection
+        Using adaptador As New SqlDataAdapter(sql, Conexion)
+            For i = 0 To parametros.Length - 1 Step 2
+                adaptador.SelectCommand.Parameters.AddWithValue(CStr(parametros(i)), parametros(i + 1))
+            Next
+            Dim tabla As New DataTable()
+            adaptador.Fill(tabla)
+            Return tabla.Rows
+        End Using
+    End Function
+
+    ''' <summary>A name no other test run has used.</summary>
+    Public Function Unico(prefijo As String) As String
+        Return prefijo & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
+    End Function
+End Module

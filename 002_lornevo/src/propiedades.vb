@@ -18,6 +18,9 @@ Public Class propiedades
 
     End Sub
 
+    Sub desconectar()
+        a.Close()
+    End Sub
 
     Sub Consulta(sql As String, tabla As String)
         ds.Tables.Clear()

@@ -8,7 +8,10 @@ Imports System.Reflection
 Friend Module Ventanas
     Public Const Conexion As String = "Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True"
 
-    ''' <summary>Runs accion, closes each message box that it shows and returns their texts.</summary>
+    ''' <summary>
+    ''' Runs accion, closes each message box and modal window that it shows and returns their
+    ''' texts: a message box's message, a report window's viewer text, another window's title.
+    ''' </summary>
     Public Function Mensajes(accion As Action) As List(Of String)
         Dim textos As New List(Of String)
         Using reloj As New Timer With {.Interval = 20}
@@ -17,6 +20,10 @@ Friend Module Ventanas
                     For Each ventana As Form In Application.OpenForms.Cast(Of Form)().ToList()
                         If ventana.GetType().Name = "MessageBoxForm" Then
                             textos.Add(CStr(ventana.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(ventana)))
+                            ventana.Close()
+                        ElseIf ventana.Modal Then
+                            Dim visor = ventana.Controls.Find("CrystalReportViewer1", True)
+                            textos.Add(If(visor.Length > 0, visor(0).Text, ventana.Text))
                             ventana.Close()
                         End If
                     Next

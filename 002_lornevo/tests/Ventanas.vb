@@ -46,6 +46,17 @@ Friend Module Ventanas
         End Using
     End Function
 
+    ''' <summary>Runs a statement with its parameters given as name, value, name, value...</summary>
+    Public Sub Ejecutar(sql As String, ParamArray parametros() As Object)
+        Using conexionBd As New SqlConnection(Conexion), comando As New SqlCommand(sql, conexionBd)
+            For i = 0 To parametros.Length - 1 Step 2
+                comando.Parameters.AddWithValue(CStr(parametros(i)), parametros(i + 1))
+            Next
+            conexionBd.Open()
+            comando.ExecuteNonQuery()
+        End Using
+    End Sub
+
     ''' <summary>A name no other test run has used.</summary>
     Public Function Unico(prefijo As String) As String
         Return prefijo & " " & Guid.NewGuid().ToString("N").Substring(0, 8)

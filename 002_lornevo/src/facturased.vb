@@ -220,66 +220,6 @@ Public Class facturased
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs)
-
-        Dim cuentacro As String = "65502110567"
-        Dim consultafac As String
-
-        Dim conn As New SqlConnection("Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True")
-        Dim myReader As SqlDataReader
-        Dim sqlComm As New SqlCommand()
-
-        Dim registrofac As String = "insert into facturas (idempresa,idcoordinacion, fecha,total,cantidadletra,idstatus,cuentacroc) values 
-(@idempresa,@idcoordinacion,@fecha,@total,@cantidadletra,@idstatus,@cuentacroc)"
-
-        If (EjecutarComando(registrofac,
-                New SqlParameter("@idempresa", txtempresa.Text),
-                New SqlParameter("@idcoordinacion", txtnombrecor.Text),
-                New SqlParameter("@fecha", txtfexha.Value.ToString("yyyy-MM-dd")),
-                New SqlParameter("@total", txttotales.Text),
-                New SqlParameter("@cantidadletra", CantidadletrasTextBox.Text),
-                New SqlParameter("@idstatus", Txtidestatus.Text),
-                New SqlParameter("@cuentacroc", cuentacro))) Then
-
-            MessageBox.Show("Se ha Generado un Numero de Folio de Factura")
-            sqlComm.Connection = conn
-            conn.Open()
-
-            consultafac = "SELECT * FROM facturas WHERE idfacturas = (SELECT MAX(idfacturas) from facturas)"
-            sqlComm = New SqlCommand(consultafac, conn)
-            myReader = sqlComm.ExecuteReader()
-            myReader.Read()
-            Txtidfac.Text = myReader(0)
-            myReader.Close()
-
-            Dim conn1 As New SqlConnection("Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True")
-            Dim sqlCommdet As New SqlCommand("insert into detallefac (idfacturas,idconseptos,fecha,precio) values( @IDFACTURAS,@IDCONSEPTOS,@FECHA,@PRECIO )", conn1)
-
-            conn1.Open()
-            Dim row As New DataGridViewRow
-            Try
-                For Each row In DataGridView1.Rows
-                    sqlCommdet.Parameters.Clear()
-                    sqlCommdet.Parameters.AddWithValue("@IDFACTURAS", Txtidfac.Text)
-                    sqlCommdet.Parameters.AddWithValue("@IDCONSEPTOS", Convert.ToString(row.Cells("IDCONSEPTOS").Value))
-                    sqlCommdet.Parameters.AddWithValue("@FECHA", Convert.ToString(row.Cells("FECHA").Value.ToString("yyyy-MM-dd")))
-                    sqlCommdet.Parameters.AddWithValue("@PRECIO", Convert.ToString(row.Cells("PRECIO").Value))
-                    sqlCommdet.ExecuteNonQuery()
-                Next
-                MessageBox.Show("Se ha Generado un Numero de Folio de Factura")
-            Catch ex As Exception
-                MessageBox.Show("Se agregaron detalles a la Factura")
-            Finally
-                conn1.Close()
-            End Try
-        Else
-            MessageBox.Show("Error al ingresar Datos")
-        End If
-
-        conn.Close()
-
-    End Sub
-
     Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs)
 
     End Sub
@@ -314,30 +254,6 @@ Public Class facturased
 
     Private Sub IdfacturasTextBox_TextChanged(sender As Object, e As EventArgs)
 
-    End Sub
-
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
-        'Limpiamos la ventana
-        txtnombree.Text = ""
-        txtdireccion.Text = ""
-        txtestado.Text = ""
-        TextTelefono.Text = ""
-        txtnombrecor.Text = ""
-        txtrazon1.Text = ""
-        txtidcoor.Text = ""
-        txttotales.Text = ""
-        CantidadletrasTextBox.Text = ""
-        txtempresa.Text = ""
-        DataGridView1.Rows.Clear()
-    End Sub
-
-
-    Private Sub btnimpresion_Click(sender As Object, e As EventArgs)
-        Dim myform As New frmreporFacturas()
-        Dim varfa As Integer
-        varfa = Int(Txtidfac.Text)
-        myform.idrfacturas = varfa
-        myform.ShowDialog()
     End Sub
 
     Private Sub SECCIÓNToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SECCIÓNToolStripMenuItem.Click

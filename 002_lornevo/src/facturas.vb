@@ -48,24 +48,25 @@ Public Class facturas
     Private Sub facturas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Thread.CurrentThread.CurrentCulture = New CultureInfo("es-MX")
         cone.conectar()
-        ' Set before the lists are bound: binding raises their SelectedIndexChanged handlers.
+        ' Set before the lists are bound: binding raises their SelectedIndexChanged handlers, which
+        ' read the shown texts, so each list gets its members before its rows.
         conexion = "Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True"
 
-        txtrazon1.DataSource = Lista("select * from empresa")
         txtrazon1.DisplayMember = "razonsem"
         txtrazon1.ValueMember = "razonsem"
+        txtrazon1.DataSource = Lista("select * from empresa")
 
-        txtdescrip.DataSource = Lista("select * from conseptos")
         txtdescrip.DisplayMember = "descripcion"
         txtdescrip.ValueMember = "descripcion"
+        txtdescrip.DataSource = Lista("select * from conseptos")
 
-        txtidcoor.DataSource = Lista("select * from coordinacion")
         txtidcoor.DisplayMember = "idcoordinacion"
         txtidcoor.ValueMember = "idcoordinacion"
+        txtidcoor.DataSource = Lista("select * from coordinacion")
 
-        cbostatus.DataSource = Lista("select * from estatus")
         cbostatus.DisplayMember = "nomstatus"
         cbostatus.ValueMember = "idstatus"
+        cbostatus.DataSource = Lista("select * from estatus")
     End Sub
 
     Private Sub txtrazon1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txtrazon1.SelectedIndexChanged
@@ -168,7 +169,7 @@ Public Class facturas
                     sqlCommdet.Parameters.Clear()
                     sqlCommdet.Parameters.AddWithValue("@IDFACTURAS", Txtidfac.Text)
                     sqlCommdet.Parameters.AddWithValue("@IDCONSEPTOS", Convert.ToString(row.Cells("IDCONSEPTOS").Value))
-                    sqlCommdet.Parameters.AddWithValue("@FECHA", Convert.ToString(row.Cells("FECHA").Value.ToString("yyyy-MM-dd")))
+                    sqlCommdet.Parameters.AddWithValue("@FECHA", CDate(row.Cells("FECHA").Value).ToString("yyyy-MM-dd"))
                     sqlCommdet.Parameters.AddWithValue("@PRECIO", Convert.ToString(row.Cells("PRECIO").Value))
                     sqlCommdet.ExecuteNonQuery()
                 Next

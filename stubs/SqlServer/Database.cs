@@ -87,6 +87,7 @@ public sealed class Database
                 }
                 catch (Exception e) when (e is SqliteException or FormatException or OverflowException)
                 {
+                    Console.Error.WriteLine($"refused: {statements[i]}: {e.Message}");
                     w.Error(50000, e is SqliteException s ? s.Message.Replace("SQLite Error " + s.SqliteErrorCode + ": ", "") : e.Message);
                     w.Bytes(Tokens.Done(Tokens.Error, 0, !inProc, inProc: inProc));
                     return;

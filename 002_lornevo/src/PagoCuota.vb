@@ -89,7 +89,7 @@ Public Class PagoCuota
             txtempresa.Text = datas.Tables("datos").Rows(0)(1).ToString
             txtidcoor.Text = datas.Tables("datos").Rows(0)(2).ToString
             Txtidestatus.Text = datas.Tables("datos").Rows(0)(6).ToString
-            txtfexha.Text = datas.Tables("datos").Rows(0)(3).ToString
+            txtfexha.Value = datas.Tables("datos").Rows(0)(3)
             CantidadletrasTextBox.Text = datas.Tables("datos").Rows(0)(5).ToString
             MessageBox.Show("FALTA AGREGAR PAGOS A LA FACTURA")
         Else
@@ -104,7 +104,7 @@ Public Class PagoCuota
                 txtempresa.Text = dataa.Tables("datos").Rows(0)(1).ToString
                 txtidcoor.Text = dataa.Tables("datos").Rows(0)(2).ToString
                 Txtidestatus.Text = dataa.Tables("datos").Rows(0)(6).ToString
-                txtfexha.Text = dataa.Tables("datos").Rows(0)(3).ToString
+                txtfexha.Value = dataa.Tables("datos").Rows(0)(3)
                 CantidadletrasTextBox.Text = dataa.Tables("datos").Rows(0)(5).ToString
                 MessageBox.Show("LA FACTURA YA ESTA LIQUIDADA")
             Else

@@ -105,7 +105,7 @@ Public Class Pagofac
             txtempresa.Text = datasql.Tables("datos").Rows(0).Item(1).ToString()
             txtidcoor.Text = datasql.Tables("datos").Rows(0).Item(2).ToString()
             Txtidestatus.Text = datasql.Tables("datos").Rows(0).Item(6).ToString()
-            txtfexha.Text = datasql.Tables("datos").Rows(0).Item(3).ToString()
+            txtfexha.Value = datasql.Tables("datos").Rows(0).Item(3)
             CantidadletrasTextBox.Text = datasql.Tables("datos").Rows(0).Item(5).ToString()
             MessageBox.Show("FALTA AGREGAR PAGOS A LA FACTURA")
 
@@ -120,7 +120,7 @@ Public Class Pagofac
                 txtempresa.Text = datasql2.Tables("datos").Rows(0).Item(1).ToString()
                 txtidcoor.Text = datasql2.Tables("datos").Rows(0).Item(2).ToString()
                 Txtidestatus.Text = datasql2.Tables("datos").Rows(0).Item(6).ToString()
-                txtfexha.Text = datasql2.Tables("datos").Rows(0).Item(3).ToString()
+                txtfexha.Value = datasql2.Tables("datos").Rows(0).Item(3)
                 CantidadletrasTextBox.Text = datasql2.Tables("datos").Rows(0).Item(5).ToString()
                 MessageBox.Show("LA FACTURA YA ESTA LIQUIDADA")
 

@@ -100,7 +100,7 @@ Public Class cuotased
             txtempresa.Text = ds2.Tables("datos").Rows(0)(1).ToString
             txtidcoor.Text = ds2.Tables("datos").Rows(0)(2).ToString
             Txtidestatus.Text = ds2.Tables("datos").Rows(0)(6).ToString
-            txtfexha.Text = ds2.Tables("datos").Rows(0)(3).ToString
+            txtfexha.Value = ds2.Tables("datos").Rows(0)(3)
             CantidadletrasTextBox.Text = ds2.Tables("datos").Rows(0)(5).ToString
         Else
             MessageBox.Show("LA CUOTA NO EXISTE O ES UNA FACTURA CANCELADA, PAGADA ")

@@ -391,7 +391,7 @@ facturas where idfacturas =@idfac and idstatus = 1", conn)
             txtempresa.Text = registros1.Tables("datos").Rows(0)(1).ToString
             txtidcoor.Text = registros1.Tables("datos").Rows(0)(2).ToString
             Txtidestatus.Text = registros1.Tables("datos").Rows(0)(6).ToString
-            txtfexha.Text = registros1.Tables("datos").Rows(0)(3).ToString
+            txtfexha.Value = registros1.Tables("datos").Rows(0)(3)
             CantidadletrasTextBox.Text = registros1.Tables("datos").Rows(0)(5).ToString
         Else
             MessageBox.Show("LA FACTURA NO EXISTE O ES UNA FACTURA CANCELADA")

@@ -57,6 +57,11 @@ Friend Module Ventanas
         End Using
     End Sub
 
+    ''' <summary>Clicks a control that has no PerformClick, such as a label.</summary>
+    Public Sub Clic(control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>A name no other test run has used.</summary>
     Public Function Unico(prefijo As String) As String
         Return prefijo & " " & Guid.NewGuid().ToString("N").Substring(0, 8)

@@ -73,10 +73,10 @@ Public Class cuotas
 
         Me.Adatador.Fill(data)
         ' Binding selects the first status, so its handler fills Txtidestatus before any cuota is
-        ' saved. The insert depends on that value.
-        cbostatus.DataSource = data.Tables(0)
+        ' saved. The insert depends on that value, so the list gets its members before its rows.
         cbostatus.DisplayMember = "nomstatus"
         cbostatus.ValueMember = "idstatus"
+        cbostatus.DataSource = data.Tables(0)
 
 
     End Sub

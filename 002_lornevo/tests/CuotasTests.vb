@@ -21,4 +21,48 @@ Public Class CuotasTests
             Assert.Equal({"PENDIENTE", "LIQUIDADA", "CANCELADA"}, Textos(ventana.cbostatus))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub FacturarSavesTheCuotaWithItsLinesAndImprimirPrintsIt()
+        Dim empresa = Unico("Empresa")
+        NuevaEmpresa(empresa)
+        Dim coordinacion = NuevaCoordinacion(Unico("Coordinacion"))
+        Dim concepto1 = Unico("Cuota")
+        Dim concepto2 = Unico("Cuota")
+        NuevoConcepto("conseptosc", concepto1, 1500D)
+        NuevoConcepto("conseptosc", concepto2, 250D)
+
+        Using ventana = DesdeMenu(Of lornevo.cuotas)("Nueva Cuota")
+            ventana.txtrazon.SelectedValue = empresa
+            ventana.txtidcoor.SelectedValue = coordinacion
+            ventana.Button3.PerformClick()
+            ventana.txtdescrip.SelectedValue = concepto1
+            ventana.Button5.PerformClick()
+            ventana.txtdescrip.SelectedValue = concepto2
+            ventana.Button5.PerformClick()
+            Assert.Equal("$1,750.00", ventana.txttotales.Text)
+            Assert.Equal("MIL SETECIENTOS CINCUENTA PESOS 00/100 M.N.", ventana.CantidadletrasTextBox.Text)
+
+            Assert.Equal({"Se ha Generado un Numero de Folio de la Cuota", "Se ha Generado un Numero de Folio de la Cuota"},
+                         Mensajes(Sub() ventana.Button1.PerformClick()))
+            Dim folio = CInt(ventana.Txtidfac.Text)
+            Dim cuota = Filas("select * from cuota where idcuota = @id", "@id", folio)(0)
+            Assert.Equal(1750D, CDec(cuota("totalc")))
+            Assert.Equal(coordinacion, CInt(cuota("idcoordinacion")))
+            Assert.Equal(1, CInt(cuota("idstatus")))
+            Assert.Equal(2, Filas("select * from detallecuo where idcuota = @id", "@id", folio).Count)
+
+            Assert.Equal({"Report: CuoReport1.rpt" & vbLf & "@idCuota = " & folio}, Mensajes(Sub() ventana.btnimpresion.PerformClick()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ItsMenuOpensEditarCuotaAndPagarCuotas()
+        Using ventana = DesdeMenu(Of lornevo.cuotas)("Nueva Cuota")
+            ventana.BUSCARFACTURASToolStripMenuItem.PerformClick()
+            ventana.IrASecciónToolStripMenuItem.PerformClick()
+            Application.OpenForms.OfType(Of lornevo.cuotased)().Single().Close()
+            Application.OpenForms.OfType(Of lornevo.PagoCuota)().Single().Close()
+        End Using
+    End Sub
 End Class

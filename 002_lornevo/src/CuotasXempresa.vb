@@ -34,9 +34,9 @@ Public Class CuotasXempresa
         Adatador.Fill(data)
         ' Binding raises SelectedIndexChanged, which queries with conexion, so conexion must
         ' already be assigned here.
-        cbostatus.DataSource = data.Tables(0)
         cbostatus.DisplayMember = "nomstatus"
         cbostatus.ValueMember = "idstatus"
+        cbostatus.DataSource = data.Tables(0)
         'MOSTRAR - cuotatotales
         conexion = "Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True"
         cone.conectar()

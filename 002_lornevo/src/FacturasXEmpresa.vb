@@ -35,9 +35,9 @@ Public Class FacturasXEmpresa
         Adatador.Fill(data)
         ' Binding the list raises SelectedIndexChanged, whose handler uses conexion, so conexion
         ' must already be assigned here.
-        cbostatus.DataSource = data.Tables(0)
         cbostatus.DisplayMember = "nomstatus"
         cbostatus.ValueMember = "idstatus"
+        cbostatus.DataSource = data.Tables(0)
 
         conexion = "Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True"
         Call cone.conectar()

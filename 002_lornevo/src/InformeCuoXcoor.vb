@@ -42,9 +42,9 @@ Public Class InformeCuoXcoor
 
         ' Binding raises SelectedIndexChanged on cbostatus, so conexion must already be assigned
         ' before this line.
-        cbostatus.DataSource = data.Tables(0)
         cbostatus.DisplayMember = "nomstatus"
         cbostatus.ValueMember = "idstatus"
+        cbostatus.DataSource = data.Tables(0)
         '----------------------------------------------------------
 
         conexion = "Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True"

@@ -33,9 +33,9 @@ Public Class InformeFacXCoor
         Adatador.Fill(data)
         ' Binding fires cbostatus_SelectedIndexChanged, which reads conexion, so conexion must be
         ' set before this line.
-        cbostatus.DataSource = data.Tables(0)
         cbostatus.DisplayMember = "nomstatus"
         cbostatus.ValueMember = "idstatus"
+        cbostatus.DataSource = data.Tables(0)
         conexion = "Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True"
         cone.conectar()
         Adatador = New SqlDataAdapter(consulta, conexion)

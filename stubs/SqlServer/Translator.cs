@@ -23,7 +23,7 @@ public static class Translator
     /// <summary>The T-SQL of one request in SQLite's dialect.</summary>
     public static string Translate(string sql)
     {
-        sql = MoneyText.Replace(sql, m => $"moneytext({m.Groups["e"].Value})");
+        sql = MoneyText.Replace(sql, m => $" moneytext({m.Groups["e"].Value})");
         var result = new StringBuilder();
         foreach (var (text, isString) in Pieces(sql))
         {

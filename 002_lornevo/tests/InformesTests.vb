@@ -53,4 +53,40 @@ Public Class InformesTests
     Public Sub DuesByCompany()
         Informe(DesdeMenu(Of lornevo.CuotasXempresa)("Cuotas por Empresas y Fechas"), "cuota", "cuotatotales", "idcuota", "Txtnombre", razon)
     End Sub
+
+    ''' <summary>
+    ''' Three payments of one document, two in January 2031; BUSCAR lists those two with their total
+    ''' and MOSTRAR TODO lists every payment with the total of all.
+    ''' </summary>
+    Private Sub Pagos(ventana As Form, tabla As String, pagos As String, vista As String, clave As String)
+        Dim documento = NuevoDocumento(tabla, empresa, coordinacion, New Date(2031, 1, 5), 2, 1300.5D)
+        For Each pago In {("2031-01-10", 100D), ("2031-01-31", 200.5D), ("2031-02-01", 1000D)}
+            Ejecutar("insert into " & pagos & " (" & clave & ", banco, fechaPago, precio, nCheque) values (@id, 'BBVA', @f, @p, '9')",
+                     "@id", documento, "@f", pago.Item1, "@p", pago.Item2)
+        Next
+        Using ventana
+            Control(Of DateTimePicker)(ventana, "fechainitext").Value = New Date(2031, 1, 1)
+            Control(Of DateTimePicker)(ventana, "fechafintext").Value = New Date(2031, 1, 31)
+            Control(Of Button)(ventana, "Button1").PerformClick()
+            Dim rejilla = Control(Of DataGridView)(ventana, "DataGridView1")
+            Assert.Equal({100D, 200.5D}, CType(rejilla.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(f) CDec(f("precio"))).OrderBy(Function(p) p))
+            Assert.Equal("$300.50", Control(Of Control)(ventana, "totalestxt").Text)
+
+            Control(Of Button)(ventana, "Button2").PerformClick()
+            Dim todos = Filas("select precio from " & vista)
+            Assert.Equal(todos.Count, CType(rejilla.DataSource, DataTable).Rows.Count)
+            Assert.Equal(todos.Cast(Of DataRow)().Sum(Function(f) CDec(f(0))).ToString("$#,##0.00", Globalization.CultureInfo.InvariantCulture),
+                         Control(Of Control)(ventana, "totalestxt").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PaidInvoices()
+        Pagos(DesdeMenu(Of lornevo.RelacionFacturasP)("Relación de Facturas Pagadas"), "facturas", "dtpfac", "facturaPagadas", "idfactura")
+    End Sub
+
+    <Fact>
+    Public Sub PaidDues()
+        Pagos(DesdeMenu(Of lornevo.RelacionCuotasP)("Relacón de Cuotas Pagadas"), "cuota", "dtpcuo", "cutasPagadas", "idcuota")
+    End Sub
 End Class

@@ -59,6 +59,8 @@ Public Class InformesTests
     ''' and MOSTRAR TODO lists every payment with the total of all.
     ''' </summary>
     Private Sub Pagos(ventana As Form, tabla As String, pagos As String, vista As String, clave As String)
+        ' The test owns the payments of early 2031: those of an earlier run go first.
+        Ejecutar("delete from " & pagos & " where fechaPago between '2031-01-01' and '2031-02-28'")
         Dim documento = NuevoDocumento(tabla, empresa, coordinacion, New Date(2031, 1, 5), 2, 1300.5D)
         For Each pago In {("2031-01-10", 100D), ("2031-01-31", 200.5D), ("2031-02-01", 1000D)}
             Ejecutar("insert into " & pagos & " (" & clave & ", banco, fechaPago, precio, nCheque) values (@id, 'BBVA', @f, @p, '9')",

@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' Database access of the maintenance windows (Alta Empresas, Coordinaciones, Conceptos): each
-''' statement runs with its values as parameters.
+''' Database access of the windows written for the program (Alta Empresas, Coordinaciones,
+''' Conceptos, Nueva Factura): each statement runs with its values as parameters.
 ''' </summary>
 Module Altas
     Private Const conexion As String = "Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True"

@@ -7,70 +7,32 @@ Imports System.Threading
 ''' concepts in conseptos.
 ''' </summary>
 Public Class facturas
-    Dim consulta As String
-    Dim conexion As String
-    Public Adatador As SqlDataAdapter
-    Private data As DataSet
     Dim cone As New propiedades
-
-    ''' <summary>
-    ''' Returns True only when at least one row was affected; a SqlException gives False.
-    ''' </summary>
-    Private Function EjecutarComando(sql As String, ParamArray parametros() As SqlParameter) As Boolean
-        Try
-            Using conn As New SqlConnection(conexion)
-                Using cmd As New SqlCommand(sql, conn)
-                    cmd.Parameters.AddRange(parametros)
-                    conn.Open()
-                    Return cmd.ExecuteNonQuery() > 0
-                End Using
-            End Using
-        Catch ex As SqlException
-            Return False
-        End Try
-    End Function
-
-    Private Function Consultar(sql As String, nombre As String, valor As Object) As DataTable
-        Dim adaptador As New SqlDataAdapter(sql, conexion)
-        adaptador.SelectCommand.Parameters.AddWithValue(nombre, valor)
-        Dim tabla As New DataTable()
-        adaptador.Fill(tabla)
-        Return tabla
-    End Function
-
-    Private Function Lista(sql As String) As DataTable
-        Dim tabla As New DataTable()
-        Adatador = New SqlDataAdapter(sql, conexion)
-        Adatador.Fill(tabla)
-        Return tabla
-    End Function
 
     Private Sub facturas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Thread.CurrentThread.CurrentCulture = New CultureInfo("es-MX")
         cone.conectar()
-        ' Set before the lists are bound: binding raises their SelectedIndexChanged handlers, which
-        ' read the shown texts, so each list gets its members before its rows.
-        conexion = "Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True"
-
+        ' Binding raises the lists' SelectedIndexChanged handlers, which read the shown texts, so
+        ' each list gets its members before its rows.
         txtrazon1.DisplayMember = "razonsem"
         txtrazon1.ValueMember = "razonsem"
-        txtrazon1.DataSource = Lista("select * from empresa")
+        txtrazon1.DataSource = Altas.Tabla("select * from empresa")
 
         txtdescrip.DisplayMember = "descripcion"
         txtdescrip.ValueMember = "descripcion"
-        txtdescrip.DataSource = Lista("select * from conseptos")
+        txtdescrip.DataSource = Altas.Tabla("select * from conseptos")
 
         txtidcoor.DisplayMember = "idcoordinacion"
         txtidcoor.ValueMember = "idcoordinacion"
-        txtidcoor.DataSource = Lista("select * from coordinacion")
+        txtidcoor.DataSource = Altas.Tabla("select * from coordinacion")
 
         cbostatus.DisplayMember = "nomstatus"
         cbostatus.ValueMember = "idstatus"
-        cbostatus.DataSource = Lista("select * from estatus")
+        cbostatus.DataSource = Altas.Tabla("select * from estatus")
     End Sub
 
     Private Sub txtrazon1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txtrazon1.SelectedIndexChanged
-        Dim empresa = Consultar("select * from empresa where razonsem = @razonsem", "@razonsem", txtrazon1.Text)
+        Dim empresa = Altas.Tabla("select * from empresa where razonsem = @razonsem", New SqlParameter("@razonsem", txtrazon1.Text))
         If empresa.Rows.Count > 0 Then
             txtempresa.Text = empresa.Rows(0)("idempresa").ToString()
             txtnombree.Text = empresa.Rows(0)("nombreem").ToString()
@@ -81,7 +43,7 @@ Public Class facturas
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim coordinacion = Consultar("select * from coordinacion where idcoordinacion = @idcoordinacion", "@idcoordinacion", txtidcoor.Text)
+        Dim coordinacion = Altas.Tabla("select * from coordinacion where idcoordinacion = @idcoordinacion", New SqlParameter("@idcoordinacion", txtidcoor.Text))
         If coordinacion.Rows.Count > 0 Then
             txtnombrecor.Text = coordinacion.Rows(0)("nombrec").ToString()
         Else
@@ -90,7 +52,7 @@ Public Class facturas
     End Sub
 
     Private Sub txtdescrip_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txtdescrip.SelectedIndexChanged
-        Dim concepto = Consultar("select * from conseptos where descripcion = @descripcion", "@descripcion", txtdescrip.Text)
+        Dim concepto = Altas.Tabla("select * from conseptos where descripcion = @descripcion", New SqlParameter("@descripcion", txtdescrip.Text))
         If concepto.Rows.Count > 0 Then
             txtconceptos.Text = concepto.Rows(0)("idconseptos").ToString()
             txtprecio.Text = CDec(concepto.Rows(0)("precio")).ToString("0.00", CultureInfo.InvariantCulture)
@@ -98,7 +60,7 @@ Public Class facturas
     End Sub
 
     Private Sub cbostatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbostatus.SelectedIndexChanged
-        Dim estatus = Consultar("select * from estatus where nomstatus = @nomstatus", "@nomstatus", cbostatus.Text)
+        Dim estatus = Altas.Tabla("select * from estatus where nomstatus = @nomstatus", New SqlParameter("@nomstatus", cbostatus.Text))
         If estatus.Rows.Count > 0 Then
             Txtidestatus.Text = estatus.Rows(0)("idstatus").ToString()
         End If
@@ -139,7 +101,7 @@ Public Class facturas
         Dim registrofac As String = "insert into facturas (idempresa,idcoordinacion, fecha,total,cantidadletra,idstatus,cuentacroc) values 
 (@idempresa,@idcoordinacion,@fecha,@total,@cantidadletra,@idstatus,@cuentacroc)"
 
-        If (EjecutarComando(registrofac,
+        If (Altas.Ejecutar(registrofac,
                 New SqlParameter("@idempresa", txtempresa.Text),
                 New SqlParameter("@idcoordinacion", txtidcoor.Text),
                 New SqlParameter("@fecha", txtfexha.Value.ToString("yyyy-MM-dd")),

@@ -5,9 +5,7 @@ Friend Module Datos
     ''' <summary>Inserts a row and returns its new identity.</summary>
     Public Function Insertar(sql As String, ParamArray parametros() As Object) As Integer
         Using conexionBd As New SqlConnection(Conexion), comando As New SqlCommand(sql & "; SELECT SCOPE_IDENTITY()", conexionBd)
-            For i = 0 To parametros.Length - 1 Step 2
-                comando.Parameters.AddWithValue(CStr(parametros(i)), parametros(i + 1))
-            Next
+            AgregarParametros(comando.Parameters, parametros)
             conexionBd.Open()
             Return CInt(comando.ExecuteScalar())
         End Using

@@ -34,12 +34,17 @@ Friend Module Ventanas
         Return textos
     End Function
 
+    ''' <summary>Adds parameters given as name, value, name, value...</summary>
+    Public Sub AgregarParametros(coleccion As SqlParameterCollection, parametros() As Object)
+        For i = 0 To parametros.Length - 1 Step 2
+            coleccion.AddWithValue(CStr(parametros(i)), parametros(i + 1))
+        Next
+    End Sub
+
     ''' <summary>The rows of a query, with its parameters given as name, value, name, value...</summary>
     Public Function Filas(sql As String, ParamArray parametros() As Object) As DataRowCollection
         Using adaptador As New SqlDataAdapter(sql, Conexion)
-            For i = 0 To parametros.Length - 1 Step 2
-                adaptador.SelectCommand.Parameters.AddWithValue(CStr(parametros(i)), parametros(i + 1))
-            Next
+            AgregarParametros(adaptador.SelectCommand.Parameters, parametros)
             Dim tabla As New DataTable()
             adaptador.Fill(tabla)
             Return tabla.Rows
@@ -49,9 +54,7 @@ Friend Module Ventanas
     ''' <summary>Runs a statement with its parameters given as name, value, name, value...</summary>
     Public Sub Ejecutar(sql As String, ParamArray parametros() As Object)
         Using conexionBd As New SqlConnection(Conexion), comando As New SqlCommand(sql, conexionBd)
-            For i = 0 To parametros.Length - 1 Step 2
-                comando.Parameters.AddWithValue(CStr(parametros(i)), parametros(i + 1))
-            Next
+            AgregarParametros(comando.Parameters, parametros)
             conexionBd.Open()
             comando.ExecuteNonQuery()
         End Using

@@ -27,7 +27,7 @@ public sealed class TokenWriter
 {
     // SQL_Latin1_General_CP1_CI_AS: code page 1252, the one the varchar columns are sent in.
     static readonly byte[] Collation = { 0x09, 0x04, 0xD0, 0x00, 0x34 };
-    static readonly Encoding Latin1 = Encoding.GetEncoding(1252);
+    internal static readonly Encoding Latin1 = Encoding.GetEncoding(1252);
     readonly MemoryStream m = new();
 
     public byte[] ToArray() => m.ToArray();
@@ -170,7 +170,6 @@ public sealed class TokenWriter
 /// <summary>Reads the RPC parameters that SqlClient sends, each with its TYPE_INFO.</summary>
 public sealed class TdsReader
 {
-    static readonly Encoding Latin1 = Encoding.GetEncoding(1252);
     readonly byte[] b;
     int p;
 
@@ -247,7 +246,7 @@ public sealed class TdsReader
                 bool unicode = type is 0xE7 or 0xEF;
                 byte[] v = max == 0xFFFF ? Plp() : VarLength();
                 if (v == null) return null;
-                return unicode ? Encoding.Unicode.GetString(v) : Latin1.GetString(v);
+                return unicode ? Encoding.Unicode.GetString(v) : TokenWriter.Latin1.GetString(v);
             }
             case 0xA5: case 0xAD: // VARBINARY, BINARY
             {
@@ -260,7 +259,7 @@ public sealed class TdsReader
                 int n = Int32();
                 if (n == -1) return null;
                 byte[] v = Take(n);
-                return type == 0x63 ? Encoding.Unicode.GetString(v) : Latin1.GetString(v);
+                return type == 0x63 ? Encoding.Unicode.GetString(v) : TokenWriter.Latin1.GetString(v);
             }
             default:
                 throw new InvalidDataException($"parameter type 0x{type:X2} is not handled");

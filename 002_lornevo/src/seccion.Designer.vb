@@ -78,6 +78,7 @@ Partial Class seccion
         'MenuStrip1
         '
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArchivoToolStripMenuItem, Me.FacturasToolStripMenuItem, Me.CuotasToolStripMenuItem, Me.EmpresasToolStripMenuItem, Me.CoordinacionesToolStripMenuItem, Me.AltaConceptosToolStripMenuItem, Me.ToolStripMenuItem1})
+        Me.MenuStrip1.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(630, 24)

@@ -9,6 +9,11 @@ Public Class InicioTests
         aplicacion.GetType().GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(aplicacion, Nothing)
         Dim principal = CType(tipo.GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(aplicacion), Form)
         Assert.IsType(Of lornevo.seccion)(principal)
+        principal.Show()
+        Dim barra = CType(principal, lornevo.seccion).MenuStrip1
+        For Each elemento As ToolStripItem In barra.Items
+            Assert.True(elemento.Placement = ToolStripItemPlacement.Main AndAlso barra.ClientRectangle.Contains(elemento.Bounds), elemento.Text)
+        Next
         principal.Dispose()
     End Sub
 

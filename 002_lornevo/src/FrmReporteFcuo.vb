@@ -11,6 +11,7 @@ Public Class FrmReporteFcuo
         Rpt_2.SetParameterValue("@fechaFin", fechaFinal)
 
         CrystalReportViewer1.ReportSource = Rpt_2
+        AddHandler Disposed, Sub() Rpt_2.Dispose()
     End Sub
 
 End Class

@@ -15,6 +15,7 @@ Public Class InformeCuotasP
 
         ' Bind only after both parameters are set.
         CrystalReportViewer1.ReportSource = informecuotas
+        AddHandler Disposed, Sub() informecuotas.Dispose()
 
 
     End Sub

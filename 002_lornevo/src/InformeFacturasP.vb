@@ -13,6 +13,7 @@ Public Class InformeFacturasP
         reportFact.SetParameterValue("@fechaIni", fechainicial)
         reportFact.SetParameterValue("@fechaFin", fechafinal)
         CrystalReportViewer1.ReportSource = reportFact
+        AddHandler Disposed, Sub() reportFact.Dispose()
 
     End Sub
 End Class

@@ -75,7 +75,7 @@ Public Class ListadoCuoP
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         ' Cells(0) is the FACTURA column bound to idcuota, so reordering the grid columns changes
         ' what goes to the payment screen.
         PagoCuota.Txtidfac.Text = DataGridView1.CurrentRow.Cells(0).Value.ToString
@@ -83,9 +83,11 @@ Public Class ListadoCuoP
     End Sub
 
     ''' <summary>
-    ''' Clicking the content of any cell has the same effect as the Seleccionar button.
+    ''' Clicking the content of any cell has the same effect as the Seleccionar button; a header
+    ''' click selects nothing.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         PagoCuota.Txtidfac.Text = DataGridView1.CurrentRow.Cells(0).Value.ToString
         Me.Close()
     End Sub

@@ -84,7 +84,8 @@ Public Class ListadoFacP
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         ' Cells(0) is the FACTURA column bound to idfacturas, so moving that column changes what
-        ' is handed to Pagofac.
+        ' is handed to Pagofac. A header click hands on nothing.
+        If e.RowIndex < 0 Then Exit Sub
         Pagofac.Txtidfac.Text = DataGridView1.CurrentRow.Cells(0).Value.ToString()
         Me.Close()
     End Sub

@@ -15,7 +15,8 @@ Public Class ListadoImpresaC
 
     Private Sub DataGridView1_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentDoubleClick
         ' Cells(0) is the FACTURA column bound to idcuota, so reordering columns changes what is
-        ' returned; with no current row this throws.
+        ' returned; a header click returns nothing.
+        If e.RowIndex < 0 Then Exit Sub
         My.Forms.cuotased.Txtidfac.Text = DataGridView1.CurrentRow.Cells(0).Value.ToString
         Me.Close()
     End Sub
@@ -84,6 +85,7 @@ Public Class ListadoImpresaC
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         My.Forms.cuotased.Txtidfac.Text = DataGridView1.CurrentRow.Cells(0).Value.ToString
         Me.Close()
     End Sub
@@ -92,6 +94,7 @@ Public Class ListadoImpresaC
     ''' A single click on cell content already returns the id and closes the form.
     ''' </summary>
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         My.Forms.cuotased.Txtidfac.Text = DataGridView1.CurrentRow.Cells(0).Value.ToString
         Me.Close()
     End Sub

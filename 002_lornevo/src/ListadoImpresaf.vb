@@ -10,7 +10,8 @@ Public Class ListadoImpresaf
     Dim cone As New propiedades
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         ' Cells(0) is the FACTURA column (idfacturas), so the grid's column order must keep it
-        ' first.
+        ' first. A header click returns nothing.
+        If e.RowIndex < 0 Then Exit Sub
         facturased.Txtidfac.Text = DataGridView1.CurrentRow.Cells(0).Value.ToString
 
         Me.Close()

@@ -201,11 +201,11 @@ Public Class PagoCuota
         Dim totalt As Double = 0
         Dim resta As Double = 0
 
-        ' Both totals must be present. For a status 2 or missing cuota, txttotales is empty and
-        ' the pending amount falls back to 0.
-        If txttotales.Text <> "" And totaldepText.Text <> "" Then
+        ' The total must be present; with no deposits yet the whole total is pending. For a
+        ' status 2 or missing cuota, txttotales is empty and the pending amount falls back to 0.
+        If txttotales.Text <> "" Then
             totalt = CDbl(txttotales.Text)
-            totalr = CDbl(totaldepText.Text)
+            If totaldepText.Text <> "" Then totalr = CDbl(totaldepText.Text)
             resta = totalt - totalr
 
 
@@ -257,6 +257,11 @@ Public Class PagoCuota
     End Sub
     'INSERTA LOS VALORES DEL PAGO QUE SE LE VAN HACIENDO A LA CUOTA'
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        ' Only a pending cuota looked up with Button7 has a total; no payment goes to any other.
+        If txttotales.Text = "" Then
+            MessageBox.Show("NO SE PUDO GENERAR EL PAGO")
+            Exit Sub
+        End If
 
         Dim conectar = New SqlConnection()
         conectar.ConnectionString = conexion

@@ -232,17 +232,17 @@ Public Class Pagofac
 
         Dim totaldouble As Double
         Dim namedou As Double
-        If txttotales.Text <> "" And totaldepText.Text <> "" Then
+        If txttotales.Text <> "" Then
 
             ' Worked example: "$5,000.00" minus "$1,500.00" gives 3500, shown as "$3,500.00".
             totaldouble = txttotales.Text
-            namedou = totaldepText.Text
+            If totaldepText.Text <> "" Then namedou = totaldepText.Text
 
             DEPTOleng = totaldouble - namedou
 
             pendietetxt.Text = Format(DEPTOleng, "$#,###,##0.00")
         Else
-            ' With no total or no deposits, the pending balance shows 0.
+            ' With no total, the pending balance shows 0; with no deposits, it is the whole total.
             pendietetxt.Text = 0
         End If
 
@@ -304,6 +304,11 @@ Public Class Pagofac
     ''' the status worked out here.
     ''' </summary>
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        ' Only a pending invoice looked up with Button7 has a total; no payment goes to any other.
+        If txttotales.Text = "" Then
+            MessageBox.Show("NO SE PUDO GENERAR EL PAGO")
+            Exit Sub
+        End If
 
         'agrego los pagos a la factura en la tabla ddtpfac
         Dim cont As SqlConnection
@@ -322,8 +327,8 @@ Public Class Pagofac
             cmdIns.Parameters.AddWithValue("@nCheque", numchequetxt.Text)
             Try
                 cont.Open()
-                ' insertado is true only when a row was written. A SqlException is swallowed and
-                ' just leaves it False.
+                ' insertado is true only when a row was written. A SqlException leaves it False,
+                ' and then the payment stops with its message.
                 insertado = cmdIns.ExecuteNonQuery() > 0
             Catch ex As SqlException
                 insertado = False
@@ -344,6 +349,9 @@ Public Class Pagofac
 
             Me.DataGridView1.DataSource = datadtp.Tables("dtpfac")
 
+        Else
+            MessageBox.Show("NO SE PUDO GENERAR EL PAGO")
+            Exit Sub
         End If
         cont.ConnectionString = conexion
         Dim depTOT As New SqlClient.SqlDataAdapter("Select '$' + CONVERT(VARCHAR(40), CAST(SUM(precio) AS MONEY), 1) from dtpfac where idfactura = @idfac", cont)
@@ -386,7 +394,7 @@ Public Class Pagofac
         cta = "00000000000"
         Dim actualiza As Boolean
         ' Every column is rewritten from the form, so the boxes must still hold the values loaded
-        ' by the lookup. This update runs whether or not the insert above succeeded.
+        ' by the lookup. This update runs only after the insert above succeeded.
         Using cmdUpd As New SqlCommand("update facturas set idempresa=@idempresa,idcoordinacion=@idcoordinacion,fecha=@fecha,total=@total,cantidadletra=@cantidadletra,idstatus=@idstatus,cuentacroc=@cuentacroc where idfacturas = @idfac", cont)
             cmdUpd.Parameters.AddWithValue("@idempresa", txtempresa.Text)
             cmdUpd.Parameters.AddWithValue("@idcoordinacion", txtidcoor.Text)

@@ -143,10 +143,9 @@ Public Class RelacionCuotasP
 
     'Boton para imprimir un reporte de cuotas pagadas , por conveniencia de oficina
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        ' The short-format Text holds only the date, which CDate reads back with the es-MX
-        ' culture.
-        Dim fechainicial1 As String = Me.fechainitext.Text
-        Dim fechafinal2 As String = Me.fechafintext.Text
+        ' Only the date of each picker is taken, from its Value, so no culture reads it back.
+        Dim fechainicial1 As Date = Me.fechainitext.Value.Date
+        Dim fechafinal2 As Date = Me.fechafintext.Value.Date
 
         Dim form = New InformeCuotasP With {
                 .fechainicial = CDate(fechainicial1),
@@ -154,5 +153,6 @@ Public Class RelacionCuotasP
             }
         ' This is modal, so it returns only after the report window closes.
         form.ShowDialog()
+        form.Dispose()
     End Sub
 End Class

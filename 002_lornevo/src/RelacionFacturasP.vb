@@ -132,15 +132,15 @@ Public Class RelacionFacturasP
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        ' The report receives the pickers' text in the es-MX short format, not the yyyy-MM-dd form
-        ' the search uses.
-        Dim inepadron As String = fechainitext.Text
-        Dim finepadron As String = fechafintext.Text
+        ' The report receives only the date of each picker, from its Value.
+        Dim inepadron As Date = fechainitext.Value.Date
+        Dim finepadron As Date = fechafintext.Value.Date
         Dim fc As New InformeFacturasP
         fc.fechainicial = inepadron
         fc.fechafinal = finepadron
 
         ' Modal, so this form waits until the report window closes.
         fc.ShowDialog()
+        fc.Dispose()
     End Sub
 End Class

@@ -328,7 +328,7 @@ Public Class cuotas
                 Next
                 MessageBox.Show("Se ha Generado un Numero de Folio de la Cuota")
             Catch ex As Exception
-                MessageBox.Show("Se agregaron detalles a la Cuota")
+                MessageBox.Show("Error al ingresar Datos")
             Finally
                 cndetallefac.Close()
             End Try
@@ -378,9 +378,9 @@ Public Class cuotas
             txtprecio.Text = (ds.Tables("datosc").Rows(0).Item(2).ToString())
             txtconceptos.Text = (ds.Tables("datosc").Rows(0).Item(0).ToString())
 
-            ' CInt rounds to a whole number, so a stored price of 12.75 shows as 13.00. Text that
-            ' is not numeric throws here.
-            Dim Num As Integer = CInt(txtprecio.Text)
+            ' The stored price keeps its cents, so 12.75 shows as 12.75. Text that is not numeric
+            ' throws here.
+            Dim Num As Decimal = CDec(txtprecio.Text)
             txtprecio.Text = Format(Num, "######0.00")
 
         End If
@@ -423,11 +423,12 @@ Public Class cuotas
 
         Dim newint As Integer
 
-        ' Txtidfac is empty until FACTURAR has saved a cuota, and converting empty text throws.
-        newint = Int(Txtidfac.Text)
+        ' Txtidfac is empty until FACTURAR has saved a cuota; until then nothing is printed.
+        If Not Integer.TryParse(Txtidfac.Text, newint) Then Exit Sub
 
         Dim newcn As New frmreporCuotas With {.idcuotas = newint}
         newcn.ShowDialog()
+        newcn.Dispose()
     End Sub
 
     Private Sub SECCIÓNToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SECCIÓNToolStripMenuItem.Click

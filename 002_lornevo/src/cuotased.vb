@@ -104,6 +104,11 @@ Public Class cuotased
             CantidadletrasTextBox.Text = ds2.Tables("datos").Rows(0)(5).ToString
         Else
             MessageBox.Show("LA CUOTA NO EXISTE O ES UNA FACTURA CANCELADA, PAGADA ")
+            txtempresa.Text = " "
+            txtidcoor.Text = ""
+            Txtidestatus.Text = ""
+            txtfexha.Text = ""
+            CantidadletrasTextBox.Text = ""
         End If
 
         cone.ConnectionString = conexion
@@ -173,8 +178,9 @@ Public Class cuotased
         Dim idcuotaIns As Long
         If Long.TryParse(Txtidfac.Text, idcuotaIns) Then
             insertar = "insert into detallecuo (idcuota,  idconseptos , fecha , precio) values 
-('" & idcuotaIns.ToString(CultureInfo.InvariantCulture) & "','" & txtconceptos.Text & "','" & txtfexha.Value.ToString("yyyy-MM-dd") & "','" & txtprecio.Text & "')"
-            pase = cone.insertarfac(insertar)
+(@idcuota,@idconseptos,@fecha,@precio)"
+            pase = cone.insertarfac(insertar, New SqlParameter("@idcuota", idcuotaIns), New SqlParameter("@idconseptos", txtconceptos.Text),
+                                    New SqlParameter("@fecha", txtfexha.Value.ToString("yyyy-MM-dd")), New SqlParameter("@precio", txtprecio.Text))
         End If
         da100.Fill(ds100, "datos")
 
@@ -206,10 +212,14 @@ Public Class cuotased
         Dim pase8 As Boolean
         Dim cu As String
             Dim cuentacrocc As String = "65502110567"
-            cu = "idempresa ='" & txtempresa.Text & "',idcoordinacion='" & txtidcoor.Text & "',fechac='" & txtfexha.Value.ToString("yyyy-MM-dd") & "',totalc='" & txttotales.Text & "',cantidadletrac='" & CantidadletrasTextBox.Text & "',idstatus='" & Txtidestatus.Text & "',cuentacrocc='" & cuentacrocc & "'"
+            cu = "idempresa =@idempresa,idcoordinacion=@idcoordinacion,fechac=@fechac,totalc=@totalc,cantidadletrac=@cantidadletrac,idstatus=@idstatus,cuentacrocc=@cuentacrocc"
             Dim idcuotaAct As Long
             If Long.TryParse(Txtidfac.Text, idcuotaAct) Then
-                pase8 = cone.Actualizar("cuota", cu, "idcuota =" & idcuotaAct.ToString(CultureInfo.InvariantCulture))
+                pase8 = cone.Actualizar("cuota", cu, "idcuota =" & idcuotaAct.ToString(CultureInfo.InvariantCulture),
+                                        New SqlParameter("@idempresa", txtempresa.Text), New SqlParameter("@idcoordinacion", txtidcoor.Text),
+                                        New SqlParameter("@fechac", txtfexha.Value.ToString("yyyy-MM-dd")), New SqlParameter("@totalc", txttotales.Text),
+                                        New SqlParameter("@cantidadletrac", CantidadletrasTextBox.Text), New SqlParameter("@idstatus", Txtidestatus.Text),
+                                        New SqlParameter("@cuentacrocc", cuentacrocc))
             End If
 
             If pase8 Then
@@ -266,10 +276,11 @@ Public Class cuotased
         Dim num1 As Integer
         Dim num As String
         num = Txtidfac.Text
-        num1 = Int(num)
+        If Not Integer.TryParse(num, num1) Then Exit Sub
         Dim rep As New frmreporCuotas
         rep.idcuotas = num1
         rep.ShowDialog()
+        rep.Dispose()
 
     End Sub
 

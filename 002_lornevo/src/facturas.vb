@@ -137,7 +137,7 @@ Public Class facturas
                 Next
                 MessageBox.Show("Se ha Generado un Numero de Folio de Factura")
             Catch ex As Exception
-                MessageBox.Show("Se agregaron detalles a la Factura")
+                MessageBox.Show("Error al ingresar Datos")
             Finally
                 conn1.Close()
             End Try
@@ -167,9 +167,10 @@ Public Class facturas
     Private Sub btnimpresion_Click(sender As Object, e As EventArgs) Handles btnimpresion.Click
         Dim myform As New frmreporFacturas()
         Dim varfa As Integer
-        varfa = Int(Txtidfac.Text)
+        If Not Integer.TryParse(Txtidfac.Text, varfa) Then Exit Sub
         myform.idrfacturas = varfa
         myform.ShowDialog()
+        myform.Dispose()
     End Sub
 
     Private Sub BUSCARFACTURASToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BUSCARFACTURASToolStripMenuItem.Click

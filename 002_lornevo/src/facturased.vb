@@ -104,8 +104,8 @@ Public Class facturased
 
     ''' <summary>
     ''' Adds one concept line to the current invoice, then reloads the grid and recomputes the
-    ''' total. The grid is reloaded even when the insert fails. A line added to an invoice whose
-    ''' status is not 1 is stored but not listed.
+    ''' total. The grid is reloaded even when the insert fails, after its message. A line added to
+    ''' an invoice whose status is not 1 is stored but not listed.
     ''' </summary>
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Dim conn As New SqlConnection
@@ -125,6 +125,8 @@ Public Class facturased
                 New SqlParameter("@idconseptos", txtconceptos.Text),
                 New SqlParameter("@fecha", txtfexha.Value.ToString("yyyy-MM-dd")),
                 New SqlParameter("@precio", txtprecio.Text))) Then
+        Else
+            MessageBox.Show("Error al ingresar Datos")
         End If
         comando.Fill(registros, "datos")
         conn.ConnectionString = conexion
@@ -356,9 +358,9 @@ facturas where idfacturas =@idfac and idstatus = 1", conn)
         Dim conn As New SqlConnection
         conn.ConnectionString = conexion
         ' An aggregate without GROUP BY returns one row even when nothing matches. For an unknown
-        ' or cancelled number the total comes back empty. The not-found message comes from the
-        ' second query. CONVERT style 1 on MONEY adds thousands commas and two decimals, so 1234.5
-        ' gives "$1,234.50".
+        ' or cancelled number the total comes back empty. The not-found message, and the clearing
+        ' of the fields, come from the second query. CONVERT style 1 on MONEY adds thousands
+        ' commas and two decimals, so 1234.5 gives "$1,234.50".
         Dim comando As New SqlDataAdapter("Select '$' + CONVERT(VARCHAR(40), CAST(SUM(total) AS MONEY), 1) from facturas where idfacturas =@idfac and idstatus = 1", conn)
         comando.SelectCommand.Parameters.AddWithValue("@idfac", Txtidfac.Text)
         Dim registros As New DataSet
@@ -395,6 +397,11 @@ facturas where idfacturas =@idfac and idstatus = 1", conn)
             CantidadletrasTextBox.Text = registros1.Tables("datos").Rows(0)(5).ToString
         Else
             MessageBox.Show("LA FACTURA NO EXISTE O ES UNA FACTURA CANCELADA")
+            txtempresa.Text = " "
+            txtidcoor.Text = ""
+            Txtidestatus.Text = ""
+            txtfexha.Text = ""
+            CantidadletrasTextBox.Text = ""
 
         End If
 
@@ -538,14 +545,15 @@ facturas where idfacturas =@idfac and idstatus = 1", conn)
     End Sub
 
     ''' <summary>
-    ''' Int fails on empty or non-numeric text before the report form opens.
+    ''' With empty or non-numeric text no report form opens.
     ''' </summary>
     Private Sub Button2_Click_2(sender As Object, e As EventArgs) Handles Button2.Click
         Dim myform As New frmreporFacturas()
         Dim varfa As Integer
-        varfa = Int(Txtidfac.Text)
+        If Not Integer.TryParse(Txtidfac.Text, varfa) Then Exit Sub
         myform.idrfacturas = varfa
         myform.ShowDialog()
+        myform.Dispose()
 
     End Sub
 

@@ -10,5 +10,6 @@ Public Class frmreporCuotas
         Dim imprimircuotas As New CuoReport1
         imprimircuotas.SetParameterValue("@idCuota", idcuotas)
         CrystalReportViewer1.ReportSource = imprimircuotas
+        AddHandler Disposed, Sub() imprimircuotas.Dispose()
     End Sub
 End Class

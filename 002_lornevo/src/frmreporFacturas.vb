@@ -11,6 +11,7 @@ Public Class frmreporFacturas
         ' Name must match the report's own parameter.
         imprimirreportefacturas.SetParameterValue("@idFacturas", idrfacturas)
         CrystalReportViewer1.ReportSource = imprimirreportefacturas
+        AddHandler Disposed, Sub() imprimirreportefacturas.Dispose()
     End Sub
 
     Private Sub CrystalReportViewer1_Load(sender As Object, e As EventArgs) Handles CrystalReportViewer1.Load

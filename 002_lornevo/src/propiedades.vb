@@ -29,12 +29,16 @@ Public Class propiedades
         da.Fill(ds, tabla)
     End Sub
 
-    Function insertarfac(sql)
+    Function insertarfac(sql As String, ParamArray parametros() As SqlParameter)
         a.Open()
         comando = New SqlClient.SqlCommand(sql, a)
+        comando.Parameters.AddRange(parametros)
         Dim temp As Integer
-        temp = comando.ExecuteNonQuery()
-        a.Close()
+        Try
+            temp = comando.ExecuteNonQuery()
+        Finally
+            a.Close()
+        End Try
         If temp > 0 Then
             insertarfac = True
         Else
@@ -43,14 +47,18 @@ Public Class propiedades
     End Function
 
 
-    Function Actualizar(tabla, campos, condicion)
+    Function Actualizar(tabla As String, campos As String, condicion As String, ParamArray parametros() As SqlParameter)
         a.Open()
         Dim sql As String
         sql = "update " + tabla + " set " + campos + " where " + condicion
         comando = New SqlClient.SqlCommand(sql, a)
+        comando.Parameters.AddRange(parametros)
         Dim temp As Integer
-        temp = comando.ExecuteNonQuery()
-        a.Close()
+        Try
+            temp = comando.ExecuteNonQuery()
+        Finally
+            a.Close()
+        End Try
         If temp > 0 Then
             Actualizar = True
         Else
@@ -65,8 +73,11 @@ Public Class propiedades
         sql = "delete from " + tabla + " where " + condicion
         comando = New SqlClient.SqlCommand(sql, a)
         Dim temp As Integer
-        temp = comando.ExecuteNonQuery()
-        a.Close()
+        Try
+            temp = comando.ExecuteNonQuery()
+        Finally
+            a.Close()
+        End Try
         If temp > 0 Then
             Eliminar = True
         Else

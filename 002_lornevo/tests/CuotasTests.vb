@@ -30,24 +30,26 @@ Public Class CuotasTests
         Dim concepto1 = Unico("Cuota")
         Dim concepto2 = Unico("Cuota")
         NuevoConcepto("conseptosc", concepto1, 1500D)
-        NuevoConcepto("conseptosc", concepto2, 250D)
+        NuevoConcepto("conseptosc", concepto2, 250.75D)
 
         Using ventana = DesdeMenu(Of lornevo.cuotas)("Nueva Cuota")
             ventana.txtrazon.SelectedValue = empresa
             ventana.txtidcoor.SelectedValue = coordinacion
             ventana.Button3.PerformClick()
+            Assert.Empty(Mensajes(Sub() ventana.btnimpresion.PerformClick()))
             ventana.txtdescrip.SelectedValue = concepto1
             ventana.Button5.PerformClick()
             ventana.txtdescrip.SelectedValue = concepto2
             ventana.Button5.PerformClick()
-            Assert.Equal("$1,750.00", ventana.txttotales.Text)
-            Assert.Equal("MIL SETECIENTOS CINCUENTA PESOS 00/100 M.N.", ventana.CantidadletrasTextBox.Text)
+            Assert.Equal("$1,750.75", ventana.txttotales.Text)
+            Assert.Equal("MIL SETECIENTOS CINCUENTA PESOS 75/100 M.N.", ventana.CantidadletrasTextBox.Text)
+            Assert.Equal(250.75D, CDec(Filas("select precio from conseptosc where descripcion = @d", "@d", concepto2)(0)(0)))
 
             Assert.Equal({"Se ha Generado un Numero de Folio de la Cuota", "Se ha Generado un Numero de Folio de la Cuota"},
                          Mensajes(Sub() ventana.Button1.PerformClick()))
             Dim folio = CInt(ventana.Txtidfac.Text)
             Dim cuota = Filas("select * from cuota where idcuota = @id", "@id", folio)(0)
-            Assert.Equal(1750D, CDec(cuota("totalc")))
+            Assert.Equal(1750.75D, CDec(cuota("totalc")))
             Assert.Equal(coordinacion, CInt(cuota("idcoordinacion")))
             Assert.Equal(1, CInt(cuota("idstatus")))
             Assert.Equal(2, Filas("select * from detallecuo where idcuota = @id", "@id", folio).Count)

@@ -62,6 +62,8 @@ Public Class CuotasedTests
     Public Sub ImprimirOpensTheDuesReport()
         Using ventana = Ver()
             Assert.Equal({"Report: CuoReport1.rpt" & vbLf & "@idCuota = " & cuota}, Mensajes(Sub() ventana.Button2.PerformClick()))
+            ventana.Txtidfac.Text = ""
+            Assert.Empty(Mensajes(Sub() ventana.Button2.PerformClick()))
         End Using
     End Sub
 
@@ -72,6 +74,9 @@ Public Class CuotasedTests
             Using listado = Application.OpenForms.OfType(Of lornevo.ListadoImpresaC)().Single()
                 listado.Txtnombre.SelectedValue = razon
                 listado.fechainitext.Value = New Date(2026, 4, 1)
+                listado.fechafintext.Value = New Date(2026, 4, 7)
+                listado.Button1.PerformClick()
+                listado.Button2.PerformClick()
                 listado.fechafintext.Value = New Date(2026, 4, 8)
                 listado.Button1.PerformClick()
                 Assert.Equal({cuota}, CType(listado.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(f) CInt(f("idcuota"))))

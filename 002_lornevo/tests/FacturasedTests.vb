@@ -22,6 +22,11 @@ Public Class FacturasedTests
             Assert.Equal(razon, ventana.txtrazon1.Text)
             Assert.Equal(coordinacion, ventana.txtnombrecor.Text)
             Assert.Equal(2, ventana.DataGridView1.Rows.Cast(Of DataGridViewRow)().Count(Function(f) Not f.IsNewRow))
+
+            ventana.Txtidfac.Text = "999999"
+            Assert.Equal({"LA FACTURA NO EXISTE O ES UNA FACTURA CANCELADA"}, Mensajes(Sub() ventana.Button7.PerformClick()))
+            Assert.Equal("", ventana.txtrazon1.Text)
+            Assert.Equal("", ventana.CantidadletrasTextBox.Text)
         End Using
     End Sub
 

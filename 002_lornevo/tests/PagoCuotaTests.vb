@@ -29,6 +29,7 @@ Public Class PagoCuotaTests
         Using ventana = DesdeMenu(Of lornevo.PagoCuota)("Pagar Cuotas")
             Ver(ventana, folio)
             Assert.Equal("$1,000.00", ventana.txttotales.Text)
+            Assert.Equal("$1,000.00", ventana.pendietetxt.Text)
             Assert.Equal(razon, ventana.txtrazon1.Text)
             ventana.bancoText.Text = "HSBC"
             ventana.numchequetxt.Text = "12"
@@ -46,6 +47,25 @@ Public Class PagoCuotaTests
     End Sub
 
     <Fact>
+    Public Sub AgregarRefusesASettledCuotaAndGoesOnAfterARefusedAmount()
+        Dim liquidada = Cuota(2)
+        Dim folio = Cuota(1)
+        Using ventana = DesdeMenu(Of lornevo.PagoCuota)("Pagar Cuotas")
+            Ver(ventana, liquidada)
+            ventana.cantidadtext.Text = "$100.00"
+            Assert.Equal({"NO SE PUDO GENERAR EL PAGO"}, Mensajes(Sub() ventana.Button5.PerformClick()))
+            Assert.Equal(1000D, CDec(Filas("select totalc from cuota where idcuota = @id", "@id", liquidada)(0)(0)))
+            Assert.Empty(Filas("select * from dtpcuo where idcuota = @id", "@id", liquidada))
+
+            Ver(ventana, folio)
+            ventana.cantidadtext.Text = "cien"
+            Assert.Throws(Of SqlClient.SqlException)(Sub() ventana.Button5.PerformClick())
+            ventana.cantidadtext.Text = "$100.00"
+            Assert.Equal({"SE REALIZADO EL PAGO CORRECTAMENTE"}, Mensajes(Sub() ventana.Button5.PerformClick()))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ListarFindsPendingCuotasByCompanyAndDatesAndHandsOneBack()
         Dim folio = Cuota(1)
         Using ventana = DesdeMenu(Of lornevo.PagoCuota)("Pagar Cuotas")
@@ -53,6 +73,9 @@ Public Class PagoCuotaTests
             Using listado = Application.OpenForms.OfType(Of lornevo.ListadoCuoP)().Single()
                 listado.Txtnombre.SelectedValue = razon
                 listado.fechainitext.Value = New Date(2026, 5, 20)
+                listado.fechafintext.Value = New Date(2026, 5, 19)
+                listado.Button1.PerformClick()
+                listado.Button2.PerformClick()
                 listado.fechafintext.Value = New Date(2026, 5, 31)
                 listado.Button1.PerformClick()
                 Assert.Equal({folio}, CType(listado.DataGridView1.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(f) CInt(f("idcuota"))))

@@ -41,6 +41,7 @@ Public Class PagofacTests
         Dim folio = Factura(1)
         Using ventana = DesdeMenu(Of lornevo.Pagofac)("Pagar Facturas")
             Ver(ventana, folio)
+            Assert.Equal("$1,750.50", ventana.pendietetxt.Text)
             ventana.bancoText.Text = "Banorte"
             ventana.numchequetxt.Text = "77"
             ventana.cantidadtext.Text = "$1,000.00"
@@ -54,6 +55,23 @@ Public Class PagofacTests
             Assert.Equal(2, CInt(Filas("select idstatus from facturas where idfacturas = @id", "@id", folio)(0)(0)))
             Assert.Equal({1000D, 750.5D}, Filas("select precio from dtpfac where idfactura = @id order by precio desc", "@id", folio).
                          Cast(Of DataRow)().Select(Function(f) CDec(f(0))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AgregarRefusesASettledInvoiceAndARefusedAmount()
+        Dim liquidada = Factura(2)
+        Dim folio = Factura(1)
+        Using ventana = DesdeMenu(Of lornevo.Pagofac)("Pagar Facturas")
+            Ver(ventana, liquidada)
+            ventana.cantidadtext.Text = "$100.00"
+            Assert.Equal({"NO SE PUDO GENERAR EL PAGO"}, Mensajes(Sub() ventana.Button5.PerformClick()))
+            Assert.Equal(1750.5D, CDec(Filas("select total from facturas where idfacturas = @id", "@id", liquidada)(0)(0)))
+
+            Ver(ventana, folio)
+            ventana.cantidadtext.Text = "cien"
+            Assert.Equal({"NO SE PUDO GENERAR EL PAGO"}, Mensajes(Sub() ventana.Button5.PerformClick()))
+            Assert.Empty(Filas("select * from dtpfac where idfactura = @id", "@id", folio))
         End Using
     End Sub
 

@@ -1911,8 +1911,7 @@ public class AxCrystalReport : AxHost
         // Indexed members such as Formulas, SortFields and DataFiles are exposed as get_/set_
         // method pairs that take a short index, mirroring the control's parameterised properties.
         // The index is passed through unchecked, so range rules are whatever the control enforces.
-        string result = this.ocx.get_Formulas(index);
-        return result;
+        return this.ocx.get_Formulas(index);
     }
 
     /// <summary>
@@ -1934,8 +1933,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_SortFields", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_SortFields(index);
-        return result;
+        return this.ocx.get_SortFields(index);
     }
 
     /// <summary>
@@ -1955,8 +1953,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_GroupSortFields", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_GroupSortFields(index);
-        return result;
+        return this.ocx.get_GroupSortFields(index);
     }
 
     /// <summary>
@@ -1976,8 +1973,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_DataFiles", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_DataFiles(index);
-        return result;
+        return this.ocx.get_DataFiles(index);
     }
 
     /// <summary>
@@ -1997,8 +1993,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_GroupCondition", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_GroupCondition(index);
-        return result;
+        return this.ocx.get_GroupCondition(index);
     }
 
     /// <summary>
@@ -2018,8 +2013,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_SectionMinHeight", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_SectionMinHeight(index);
-        return result;
+        return this.ocx.get_SectionMinHeight(index);
     }
 
     /// <summary>
@@ -2039,8 +2033,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_SectionFormat", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_SectionFormat(index);
-        return result;
+        return this.ocx.get_SectionFormat(index);
     }
 
     /// <summary>
@@ -2060,8 +2053,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_SectionLineHeight", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_SectionLineHeight(index);
-        return result;
+        return this.ocx.get_SectionLineHeight(index);
     }
 
     /// <summary>
@@ -2081,8 +2073,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_SectionFont", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_SectionFont(index);
-        return result;
+        return this.ocx.get_SectionFont(index);
     }
 
     /// <summary>
@@ -2102,8 +2093,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_StoredProcParam", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_StoredProcParam(index);
-        return result;
+        return this.ocx.get_StoredProcParam(index);
     }
 
     /// <summary>
@@ -2123,8 +2113,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_GraphType", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_GraphType(index);
-        return result;
+        return this.ocx.get_GraphType(index);
     }
 
     /// <summary>
@@ -2144,8 +2133,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_GraphData", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_GraphData(index);
-        return result;
+        return this.ocx.get_GraphData(index);
     }
 
     /// <summary>
@@ -2165,8 +2153,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_GraphText", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_GraphText(index);
-        return result;
+        return this.ocx.get_GraphText(index);
     }
 
     /// <summary>
@@ -2186,8 +2173,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_GraphOptions", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_GraphOptions(index);
-        return result;
+        return this.ocx.get_GraphOptions(index);
     }
 
     /// <summary>
@@ -2207,8 +2193,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_ParameterFields", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_ParameterFields(index);
-        return result;
+        return this.ocx.get_ParameterFields(index);
     }
 
     /// <summary>
@@ -2228,8 +2213,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("get_LogonInfo", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.get_LogonInfo(index);
-        return result;
+        return this.ocx.get_LogonInfo(index);
     }
 
     /// <summary>
@@ -2262,8 +2246,7 @@ public class AxCrystalReport : AxHost
             throw new InvalidActiveXStateException("PrintReport", ActiveXInvokeKind.MethodInvoke);
         // The short result comes directly from the control and is returned unchanged. This wrapper
         // does not interpret it.
-        short result = this.ocx.PrintReport();
-        return result;
+        return this.ocx.PrintReport();
     }
 
     /// <summary>
@@ -2315,8 +2298,7 @@ public class AxCrystalReport : AxHost
             throw new InvalidActiveXStateException("PageCount", ActiveXInvokeKind.MethodInvoke);
         // The count is read from the control on every call. It is not cached, so it reflects the
         // current report state.
-        short result = this.ocx.PageCount();
-        return result;
+        return this.ocx.PageCount();
     }
 
     /// <summary>
@@ -2368,8 +2350,7 @@ public class AxCrystalReport : AxHost
     {
         if (this.ocx == null)
             throw new InvalidActiveXStateException("FetchSelectionFormula", ActiveXInvokeKind.MethodInvoke);
-        string result = this.ocx.FetchSelectionFormula();
-        return result;
+        return this.ocx.FetchSelectionFormula();
     }
 
     /// <summary>
@@ -2393,8 +2374,7 @@ public class AxCrystalReport : AxHost
             throw new InvalidActiveXStateException("RetrieveDataFiles", ActiveXInvokeKind.MethodInvoke);
         // Returns the control's short result unchanged. The data-file entries themselves are read
         // through get_DataFiles.
-        short result = this.ocx.RetrieveDataFiles();
-        return result;
+        return this.ocx.RetrieveDataFiles();
     }
 
     /// <summary>
@@ -2406,8 +2386,7 @@ public class AxCrystalReport : AxHost
             throw new InvalidActiveXStateException("RetrieveLogonInfo", ActiveXInvokeKind.MethodInvoke);
         // Returns the control's short result unchanged. The logon entries themselves are read
         // through get_LogonInfo.
-        short result = this.ocx.RetrieveLogonInfo();
-        return result;
+        return this.ocx.RetrieveLogonInfo();
     }
 
     /// <summary>
@@ -2430,8 +2409,7 @@ public class AxCrystalReport : AxHost
             throw new InvalidActiveXStateException("RetrieveStoredProcParams", ActiveXInvokeKind.MethodInvoke);
         // Returns the control's short result unchanged. The parameters are read through
         // get_StoredProcParam.
-        short result = this.ocx.RetrieveStoredProcParams();
-        return result;
+        return this.ocx.RetrieveStoredProcParams();
     }
 
     /// <summary>
@@ -2444,8 +2422,7 @@ public class AxCrystalReport : AxHost
         // The server name, database and credentials are passed through to the control unchanged.
         // The short result is whatever the control returns and may be the id that LogOffServer
         // later takes.
-        short result = this.ocx.LogOnServer(dll, server, database, userid, password);
-        return result;
+        return this.ocx.LogOnServer(dll, server, database, userid, password);
     }
 
     /// <summary>
@@ -2469,8 +2446,7 @@ public class AxCrystalReport : AxHost
             throw new InvalidActiveXStateException("GetNSubreports", ActiveXInvokeKind.MethodInvoke);
         // Returns the control's subreport count, which pairs with the index that
         // GetNthSubreportName takes.
-        short result = this.ocx.GetNSubreports();
-        return result;
+        return this.ocx.GetNSubreports();
     }
 
     /// <summary>
@@ -2481,8 +2457,7 @@ public class AxCrystalReport : AxHost
         if (this.ocx == null)
             throw new InvalidActiveXStateException("GetNthSubreportName", ActiveXInvokeKind.MethodInvoke);
         // Forwards n unchanged. Valid values of n follow the control's own indexing of subreports.
-        string result = this.ocx.GetNthSubreportName(n);
-        return result;
+        return this.ocx.GetNthSubreportName(n);
     }
 
     /// <summary>
@@ -2520,14 +2495,14 @@ public class AxCrystalReport : AxHost
         this.ocx.SetTablePrivateData(tableIndex, dataTag, data);
     }
 
-        #endregion
+    #endregion
 
     #region Event dispatch
 
     /// <summary>
     /// Creates the event sink.
     /// </summary>
-        protected override void CreateSink()
+    protected override void CreateSink()
     {
         try
         {
@@ -2561,7 +2536,7 @@ public class AxCrystalReport : AxHost
         }
     }
 
-        #endregion
+    #endregion
 
     /// <summary>
     /// Called by AxHost when the underlying ActiveX control has been instantiated.

@@ -431,11 +431,11 @@ Public Class cuotas
         newcn.Dispose()
     End Sub
 
-    Private Sub SECCIÓNToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SECCIÓNToolStripMenuItem.Click
+    Private Sub ArchivoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArchivoToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub BUSCARFACTURASToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BUSCARFACTURASToolStripMenuItem.Click
+    Private Sub EditarOCancelarCuotasImpresasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditarOCancelarCuotasImpresasToolStripMenuItem.Click
 
         ' This uses the default form instance, so choosing the item again shows the same window
         ' rather than a new one.
@@ -443,7 +443,7 @@ Public Class cuotas
 
     End Sub
 
-    Private Sub IrASecciónToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IrASecciónToolStripMenuItem.Click
+    Private Sub PagarCuotasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PagarCuotasToolStripMenuItem.Click
 
         PagoCuota.Show()
     End Sub

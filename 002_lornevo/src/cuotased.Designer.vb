@@ -75,7 +75,7 @@ Partial Class cuotased
         Me.Label2 = New System.Windows.Forms.Label()
         Me.txttotales = New System.Windows.Forms.TextBox()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.SECCIÓNToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ArchivoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BUSCARFACTURASToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PagarFacturasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EDITARFACTURASToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -543,19 +543,19 @@ Partial Class cuotased
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SECCIÓNToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArchivoToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1028, 24)
         Me.MenuStrip1.TabIndex = 82
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'SECCIÓNToolStripMenuItem
+        'ArchivoToolStripMenuItem
         '
-        Me.SECCIÓNToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BUSCARFACTURASToolStripMenuItem, Me.EDITARFACTURASToolStripMenuItem, Me.IrASecciónToolStripMenuItem})
-        Me.SECCIÓNToolStripMenuItem.Name = "SECCIÓNToolStripMenuItem"
-        Me.SECCIÓNToolStripMenuItem.Size = New System.Drawing.Size(60, 20)
-        Me.SECCIÓNToolStripMenuItem.Text = "Archivo"
+        Me.ArchivoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BUSCARFACTURASToolStripMenuItem, Me.EDITARFACTURASToolStripMenuItem, Me.IrASecciónToolStripMenuItem})
+        Me.ArchivoToolStripMenuItem.Name = "ArchivoToolStripMenuItem"
+        Me.ArchivoToolStripMenuItem.Size = New System.Drawing.Size(60, 20)
+        Me.ArchivoToolStripMenuItem.Text = "Archivo"
         '
         'BUSCARFACTURASToolStripMenuItem
         '
@@ -686,7 +686,7 @@ Partial Class cuotased
     Friend WithEvents Label2 As Label
     Friend WithEvents txttotales As TextBox
     Friend WithEvents MenuStrip1 As MenuStrip
-    Friend WithEvents SECCIÓNToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ArchivoToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents BUSCARFACTURASToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents PagarFacturasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents EDITARFACTURASToolStripMenuItem As ToolStripMenuItem

@@ -86,9 +86,9 @@ Partial Class facturas
         Me.Txtidestatus = New System.Windows.Forms.TextBox()
         Me.Txtidfac = New System.Windows.Forms.TextBox()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.SECCIÓNToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BUSCARFACTURASToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.IrASecciónToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ArchivoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EditarOCancelarFacturasImpresasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PagarFacturasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Button4 = New System.Windows.Forms.Button()
         CType(Me.PictureBox13, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FacturascDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -595,31 +595,31 @@ Partial Class facturas
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SECCIÓNToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArchivoToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(964, 24)
         Me.MenuStrip1.TabIndex = 56
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'SECCIÓNToolStripMenuItem
+        'ArchivoToolStripMenuItem
         '
-        Me.SECCIÓNToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BUSCARFACTURASToolStripMenuItem, Me.IrASecciónToolStripMenuItem})
-        Me.SECCIÓNToolStripMenuItem.Name = "SECCIÓNToolStripMenuItem"
-        Me.SECCIÓNToolStripMenuItem.Size = New System.Drawing.Size(60, 20)
-        Me.SECCIÓNToolStripMenuItem.Text = "Archivo"
+        Me.ArchivoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EditarOCancelarFacturasImpresasToolStripMenuItem, Me.PagarFacturasToolStripMenuItem})
+        Me.ArchivoToolStripMenuItem.Name = "ArchivoToolStripMenuItem"
+        Me.ArchivoToolStripMenuItem.Size = New System.Drawing.Size(60, 20)
+        Me.ArchivoToolStripMenuItem.Text = "Archivo"
         '
-        'BUSCARFACTURASToolStripMenuItem
+        'EditarOCancelarFacturasImpresasToolStripMenuItem
         '
-        Me.BUSCARFACTURASToolStripMenuItem.Name = "BUSCARFACTURASToolStripMenuItem"
-        Me.BUSCARFACTURASToolStripMenuItem.Size = New System.Drawing.Size(253, 22)
-        Me.BUSCARFACTURASToolStripMenuItem.Text = "Editar o Cancelar Facturas Impresas"
+        Me.EditarOCancelarFacturasImpresasToolStripMenuItem.Name = "EditarOCancelarFacturasImpresasToolStripMenuItem"
+        Me.EditarOCancelarFacturasImpresasToolStripMenuItem.Size = New System.Drawing.Size(253, 22)
+        Me.EditarOCancelarFacturasImpresasToolStripMenuItem.Text = "Editar o Cancelar Facturas Impresas"
         '
-        'IrASecciónToolStripMenuItem
+        'PagarFacturasToolStripMenuItem
         '
-        Me.IrASecciónToolStripMenuItem.Name = "IrASecciónToolStripMenuItem"
-        Me.IrASecciónToolStripMenuItem.Size = New System.Drawing.Size(253, 22)
-        Me.IrASecciónToolStripMenuItem.Text = "Pagar Facturas"
+        Me.PagarFacturasToolStripMenuItem.Name = "PagarFacturasToolStripMenuItem"
+        Me.PagarFacturasToolStripMenuItem.Size = New System.Drawing.Size(253, 22)
+        Me.PagarFacturasToolStripMenuItem.Text = "Pagar Facturas"
         '
         'Button4
         '
@@ -740,9 +740,9 @@ Partial Class facturas
     Friend WithEvents Txtidestatus As TextBox
     Friend WithEvents Txtidfac As TextBox
     Friend WithEvents MenuStrip1 As MenuStrip
-    Friend WithEvents SECCIÓNToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents BUSCARFACTURASToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents IrASecciónToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ArchivoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EditarOCancelarFacturasImpresasToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PagarFacturasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents Button4 As Button
     Friend WithEvents IDCONSEPTOS As DataGridViewTextBoxColumn
     Friend WithEvents FECHA As DataGridViewTextBoxColumn

@@ -173,11 +173,11 @@ Public Class facturas
         myform.Dispose()
     End Sub
 
-    Private Sub BUSCARFACTURASToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BUSCARFACTURASToolStripMenuItem.Click
+    Private Sub EditarOCancelarFacturasImpresasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditarOCancelarFacturasImpresasToolStripMenuItem.Click
         facturased.Show()
     End Sub
 
-    Private Sub IrASecciónToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IrASecciónToolStripMenuItem.Click
+    Private Sub PagarFacturasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PagarFacturasToolStripMenuItem.Click
         Pagofac.Show()
     End Sub
 End Class

@@ -57,7 +57,7 @@ Partial Class facturased
         Me.Txtidestatus = New System.Windows.Forms.TextBox()
         Me.Txtidfac = New System.Windows.Forms.TextBox()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.SECCIÓNToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ArchivoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BUSCARFACTURASToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PagarFacturasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EDITARFACTURASToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -362,19 +362,19 @@ Partial Class facturased
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SECCIÓNToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArchivoToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(964, 24)
         Me.MenuStrip1.TabIndex = 56
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'SECCIÓNToolStripMenuItem
+        'ArchivoToolStripMenuItem
         '
-        Me.SECCIÓNToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BUSCARFACTURASToolStripMenuItem, Me.EDITARFACTURASToolStripMenuItem, Me.IrASecciónToolStripMenuItem})
-        Me.SECCIÓNToolStripMenuItem.Name = "SECCIÓNToolStripMenuItem"
-        Me.SECCIÓNToolStripMenuItem.Size = New System.Drawing.Size(60, 20)
-        Me.SECCIÓNToolStripMenuItem.Text = "Archivo"
+        Me.ArchivoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BUSCARFACTURASToolStripMenuItem, Me.EDITARFACTURASToolStripMenuItem, Me.IrASecciónToolStripMenuItem})
+        Me.ArchivoToolStripMenuItem.Name = "ArchivoToolStripMenuItem"
+        Me.ArchivoToolStripMenuItem.Size = New System.Drawing.Size(60, 20)
+        Me.ArchivoToolStripMenuItem.Text = "Archivo"
         '
         'BUSCARFACTURASToolStripMenuItem
         '
@@ -715,7 +715,7 @@ Partial Class facturased
     Friend WithEvents IdfacturasTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Txtidestatus As System.Windows.Forms.TextBox
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents SECCIÓNToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArchivoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BUSCARFACTURASToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EDITARFACTURASToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IrASecciónToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

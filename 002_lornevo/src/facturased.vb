@@ -258,7 +258,7 @@ Public Class facturased
 
     End Sub
 
-    Private Sub SECCIÓNToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SECCIÓNToolStripMenuItem.Click
+    Private Sub ArchivoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArchivoToolStripMenuItem.Click
 
     End Sub
 

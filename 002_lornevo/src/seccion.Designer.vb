@@ -27,21 +27,21 @@ Partial Class seccion
         Me.Label14 = New System.Windows.Forms.Label()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ArchivoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.InformesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InformeFacturasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FacturasPorCoordinaciónYFechasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FacturasPorEmpresasYFechasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RelaciónDeFacturasPagadasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InformesCuotasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CuotasPorCoordinaciónYFechasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CuotasPorEmpresasYFechasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RelaciónDeFacturasPagadasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.InformesPorCoordinaciónCuotasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.RelacónDeCuotasPagadasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FacturasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NuevaFacturaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EditarFacturasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PagarFacturasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CuotasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AltaCuotasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NuevaCuotaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EditarCuotaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PagarCuotasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EmpresasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AltaEmpresasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -50,8 +50,8 @@ Partial Class seccion
         Me.AltaConceptosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AltaConceptosDeFacturasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AltaConceptosDeCuotasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BancosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AltaBancosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PictureBox13 = New System.Windows.Forms.PictureBox()
         Me.MenuStrip1.SuspendLayout()
         CType(Me.PictureBox13, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -77,7 +77,7 @@ Partial Class seccion
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArchivoToolStripMenuItem, Me.FacturasToolStripMenuItem, Me.CuotasToolStripMenuItem, Me.EmpresasToolStripMenuItem, Me.CoordinacionesToolStripMenuItem, Me.AltaConceptosToolStripMenuItem, Me.ToolStripMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArchivoToolStripMenuItem, Me.FacturasToolStripMenuItem, Me.CuotasToolStripMenuItem, Me.EmpresasToolStripMenuItem, Me.CoordinacionesToolStripMenuItem, Me.AltaConceptosToolStripMenuItem, Me.BancosToolStripMenuItem})
         Me.MenuStrip1.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
@@ -87,30 +87,30 @@ Partial Class seccion
         '
         'ArchivoToolStripMenuItem
         '
-        Me.ArchivoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InformesToolStripMenuItem, Me.InformesPorCoordinaciónCuotasToolStripMenuItem})
+        Me.ArchivoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InformeFacturasToolStripMenuItem, Me.InformesCuotasToolStripMenuItem})
         Me.ArchivoToolStripMenuItem.Image = My.Resources.Resources.iconfinder_Sketching_1562692
         Me.ArchivoToolStripMenuItem.Name = "ArchivoToolStripMenuItem"
         Me.ArchivoToolStripMenuItem.Size = New System.Drawing.Size(76, 20)
         Me.ArchivoToolStripMenuItem.Text = "Archivo"
         '
-        'InformesToolStripMenuItem
+        'InformeFacturasToolStripMenuItem
         '
-        Me.InformesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CuotasPorCoordinaciónYFechasToolStripMenuItem, Me.CuotasPorEmpresasYFechasToolStripMenuItem, Me.RelaciónDeFacturasPagadasToolStripMenuItem})
-        Me.InformesToolStripMenuItem.Name = "InformesToolStripMenuItem"
-        Me.InformesToolStripMenuItem.Size = New System.Drawing.Size(163, 22)
-        Me.InformesToolStripMenuItem.Text = "Informe Facturas"
+        Me.InformeFacturasToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FacturasPorCoordinaciónYFechasToolStripMenuItem, Me.FacturasPorEmpresasYFechasToolStripMenuItem, Me.RelaciónDeFacturasPagadasToolStripMenuItem})
+        Me.InformeFacturasToolStripMenuItem.Name = "InformeFacturasToolStripMenuItem"
+        Me.InformeFacturasToolStripMenuItem.Size = New System.Drawing.Size(163, 22)
+        Me.InformeFacturasToolStripMenuItem.Text = "Informe Facturas"
         '
-        'CuotasPorCoordinaciónYFechasToolStripMenuItem
+        'FacturasPorCoordinaciónYFechasToolStripMenuItem
         '
-        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem.Name = "CuotasPorCoordinaciónYFechasToolStripMenuItem"
-        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem.Size = New System.Drawing.Size(262, 22)
-        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem.Text = "Facturas por Coordinación y Fechas"
+        Me.FacturasPorCoordinaciónYFechasToolStripMenuItem.Name = "FacturasPorCoordinaciónYFechasToolStripMenuItem"
+        Me.FacturasPorCoordinaciónYFechasToolStripMenuItem.Size = New System.Drawing.Size(262, 22)
+        Me.FacturasPorCoordinaciónYFechasToolStripMenuItem.Text = "Facturas por Coordinación y Fechas"
         '
-        'CuotasPorEmpresasYFechasToolStripMenuItem
+        'FacturasPorEmpresasYFechasToolStripMenuItem
         '
-        Me.CuotasPorEmpresasYFechasToolStripMenuItem.Name = "CuotasPorEmpresasYFechasToolStripMenuItem"
-        Me.CuotasPorEmpresasYFechasToolStripMenuItem.Size = New System.Drawing.Size(262, 22)
-        Me.CuotasPorEmpresasYFechasToolStripMenuItem.Text = "Facturas por Empresas y Fechas"
+        Me.FacturasPorEmpresasYFechasToolStripMenuItem.Name = "FacturasPorEmpresasYFechasToolStripMenuItem"
+        Me.FacturasPorEmpresasYFechasToolStripMenuItem.Size = New System.Drawing.Size(262, 22)
+        Me.FacturasPorEmpresasYFechasToolStripMenuItem.Text = "Facturas por Empresas y Fechas"
         '
         'RelaciónDeFacturasPagadasToolStripMenuItem
         '
@@ -118,24 +118,24 @@ Partial Class seccion
         Me.RelaciónDeFacturasPagadasToolStripMenuItem.Size = New System.Drawing.Size(262, 22)
         Me.RelaciónDeFacturasPagadasToolStripMenuItem.Text = "Relación de Facturas Pagadas"
         '
-        'InformesPorCoordinaciónCuotasToolStripMenuItem
+        'InformesCuotasToolStripMenuItem
         '
-        Me.InformesPorCoordinaciónCuotasToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CuotasPorCoordinaciónYFechasToolStripMenuItem1, Me.CuotasPorCoordinaciónYFechasToolStripMenuItem2, Me.RelacónDeCuotasPagadasToolStripMenuItem})
-        Me.InformesPorCoordinaciónCuotasToolStripMenuItem.Name = "InformesPorCoordinaciónCuotasToolStripMenuItem"
-        Me.InformesPorCoordinaciónCuotasToolStripMenuItem.Size = New System.Drawing.Size(163, 22)
-        Me.InformesPorCoordinaciónCuotasToolStripMenuItem.Text = "Informes Cuotas"
+        Me.InformesCuotasToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CuotasPorCoordinaciónYFechasToolStripMenuItem, Me.CuotasPorEmpresasYFechasToolStripMenuItem, Me.RelacónDeCuotasPagadasToolStripMenuItem})
+        Me.InformesCuotasToolStripMenuItem.Name = "InformesCuotasToolStripMenuItem"
+        Me.InformesCuotasToolStripMenuItem.Size = New System.Drawing.Size(163, 22)
+        Me.InformesCuotasToolStripMenuItem.Text = "Informes Cuotas"
         '
-        'CuotasPorCoordinaciónYFechasToolStripMenuItem1
+        'CuotasPorCoordinaciónYFechasToolStripMenuItem
         '
-        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem1.Name = "CuotasPorCoordinaciónYFechasToolStripMenuItem1"
-        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem1.Size = New System.Drawing.Size(255, 22)
-        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem1.Text = "Cuotas por Coordinación y Fechas"
+        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem.Name = "CuotasPorCoordinaciónYFechasToolStripMenuItem"
+        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem.Size = New System.Drawing.Size(255, 22)
+        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem.Text = "Cuotas por Coordinación y Fechas"
         '
-        'CuotasPorCoordinaciónYFechasToolStripMenuItem2
+        'CuotasPorEmpresasYFechasToolStripMenuItem
         '
-        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem2.Name = "CuotasPorCoordinaciónYFechasToolStripMenuItem2"
-        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem2.Size = New System.Drawing.Size(255, 22)
-        Me.CuotasPorCoordinaciónYFechasToolStripMenuItem2.Text = "Cuotas por Empresas y Fechas"
+        Me.CuotasPorEmpresasYFechasToolStripMenuItem.Name = "CuotasPorEmpresasYFechasToolStripMenuItem"
+        Me.CuotasPorEmpresasYFechasToolStripMenuItem.Size = New System.Drawing.Size(255, 22)
+        Me.CuotasPorEmpresasYFechasToolStripMenuItem.Text = "Cuotas por Empresas y Fechas"
         '
         'RelacónDeCuotasPagadasToolStripMenuItem
         '
@@ -171,23 +171,23 @@ Partial Class seccion
         '
         'CuotasToolStripMenuItem
         '
-        Me.CuotasToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AltaCuotasToolStripMenuItem, Me.NuevaCuotaToolStripMenuItem, Me.PagarCuotasToolStripMenuItem})
+        Me.CuotasToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NuevaCuotaToolStripMenuItem, Me.EditarCuotaToolStripMenuItem, Me.PagarCuotasToolStripMenuItem})
         Me.CuotasToolStripMenuItem.Image = My.Resources.Resources.iconfinder_Know_1562699
         Me.CuotasToolStripMenuItem.Name = "CuotasToolStripMenuItem"
         Me.CuotasToolStripMenuItem.Size = New System.Drawing.Size(72, 20)
         Me.CuotasToolStripMenuItem.Text = "Cuotas"
         '
-        'AltaCuotasToolStripMenuItem
-        '
-        Me.AltaCuotasToolStripMenuItem.Name = "AltaCuotasToolStripMenuItem"
-        Me.AltaCuotasToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
-        Me.AltaCuotasToolStripMenuItem.Text = "Nueva Cuota"
-        '
         'NuevaCuotaToolStripMenuItem
         '
         Me.NuevaCuotaToolStripMenuItem.Name = "NuevaCuotaToolStripMenuItem"
         Me.NuevaCuotaToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
-        Me.NuevaCuotaToolStripMenuItem.Text = "Editar Cuota, Cancelar"
+        Me.NuevaCuotaToolStripMenuItem.Text = "Nueva Cuota"
+        '
+        'EditarCuotaToolStripMenuItem
+        '
+        Me.EditarCuotaToolStripMenuItem.Name = "EditarCuotaToolStripMenuItem"
+        Me.EditarCuotaToolStripMenuItem.Size = New System.Drawing.Size(191, 22)
+        Me.EditarCuotaToolStripMenuItem.Text = "Editar Cuota, Cancelar"
         '
         'PagarCuotasToolStripMenuItem
         '
@@ -243,19 +243,19 @@ Partial Class seccion
         Me.AltaConceptosDeCuotasToolStripMenuItem.Size = New System.Drawing.Size(218, 22)
         Me.AltaConceptosDeCuotasToolStripMenuItem.Text = "Alta Conceptos de Cuotas"
         '
-        'ToolStripMenuItem1
+        'BancosToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem2})
-        Me.ToolStripMenuItem1.Image = My.Resources.Resources.iconfinder_advantage_payment_way_1034362
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(73, 20)
-        Me.ToolStripMenuItem1.Text = "Bancos"
+        Me.BancosToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AltaBancosToolStripMenuItem})
+        Me.BancosToolStripMenuItem.Image = My.Resources.Resources.iconfinder_advantage_payment_way_1034362
+        Me.BancosToolStripMenuItem.Name = "BancosToolStripMenuItem"
+        Me.BancosToolStripMenuItem.Size = New System.Drawing.Size(73, 20)
+        Me.BancosToolStripMenuItem.Text = "Bancos"
         '
-        'ToolStripMenuItem2
+        'AltaBancosToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(180, 22)
-        Me.ToolStripMenuItem2.Text = "Alta Bancos"
+        Me.AltaBancosToolStripMenuItem.Name = "AltaBancosToolStripMenuItem"
+        Me.AltaBancosToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.AltaBancosToolStripMenuItem.Text = "Alta Bancos"
         '
         'PictureBox13
         '
@@ -294,14 +294,14 @@ Partial Class seccion
     Friend WithEvents Label14 As Label
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents ArchivoToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents InformesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents InformeFacturasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents FacturasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents NuevaFacturaToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents EditarFacturasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents PagarFacturasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents CuotasToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents AltaCuotasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents NuevaCuotaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EditarCuotaToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents PagarCuotasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents EmpresasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AltaEmpresasToolStripMenuItem As ToolStripMenuItem
@@ -310,13 +310,13 @@ Partial Class seccion
     Friend WithEvents AltaConceptosToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AltaConceptosDeFacturasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AltaConceptosDeCuotasToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents InformesPorCoordinaciónCuotasToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents InformesCuotasToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FacturasPorCoordinaciónYFechasToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FacturasPorEmpresasYFechasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents CuotasPorCoordinaciónYFechasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents CuotasPorEmpresasYFechasToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents CuotasPorCoordinaciónYFechasToolStripMenuItem1 As ToolStripMenuItem
-    Friend WithEvents CuotasPorCoordinaciónYFechasToolStripMenuItem2 As ToolStripMenuItem
     Friend WithEvents RelaciónDeFacturasPagadasToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents RelacónDeCuotasPagadasToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents BancosToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AltaBancosToolStripMenuItem As ToolStripMenuItem
 End Class

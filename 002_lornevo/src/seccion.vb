@@ -34,10 +34,7 @@ Public Class seccion
 
     End Sub
 
-    ''' <summary>
-    ''' This item shows "Editar Cuota, Cancelar", so it opens the edit and cancel window for dues.
-    ''' </summary>
-    Private Sub NuevaCuotaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NuevaCuotaToolStripMenuItem.Click
+    Private Sub EditarCuotaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditarCuotaToolStripMenuItem.Click
         cuotased.Show()
     End Sub
 
@@ -45,10 +42,7 @@ Public Class seccion
         facturas.Show()
     End Sub
 
-    ''' <summary>
-    ''' This item shows "Nueva Cuota", so it opens the window that creates dues.
-    ''' </summary>
-    Private Sub AltaCuotasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AltaCuotasToolStripMenuItem.Click
+    Private Sub NuevaCuotaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NuevaCuotaToolStripMenuItem.Click
         cuotas.Show()
     End Sub
 
@@ -76,7 +70,7 @@ Public Class seccion
         PagoCuota.Show()
     End Sub
 
-    Private Sub InformesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InformesToolStripMenuItem.Click
+    Private Sub InformeFacturasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InformeFacturasToolStripMenuItem.Click
 
     End Sub
 
@@ -84,19 +78,15 @@ Public Class seccion
         InformeCuoXcoor.Show()
     End Sub
 
-    Private Sub InformesPorCoordinaciónCuotasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InformesPorCoordinaciónCuotasToolStripMenuItem.Click
+    Private Sub InformesCuotasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InformesCuotasToolStripMenuItem.Click
 
     End Sub
 
-    ''' <summary>
-    ''' Despite the name, this item shows "Facturas por Coordinación y Fechas" under "Informe
-    ''' Facturas", so it opens the invoice report, not a dues report.
-    ''' </summary>
-    Private Sub CuotasPorCoordinaciónYFechasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CuotasPorCoordinaciónYFechasToolStripMenuItem.Click
+    Private Sub FacturasPorCoordinaciónYFechasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FacturasPorCoordinaciónYFechasToolStripMenuItem.Click
         InformeFacXCoor.Show()
     End Sub
 
-    Private Sub CuotasPorCoordinaciónYFechasToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CuotasPorCoordinaciónYFechasToolStripMenuItem1.Click
+    Private Sub CuotasPorCoordinaciónYFechasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CuotasPorCoordinaciónYFechasToolStripMenuItem.Click
         InformeCuoXcoor.Show()
     End Sub
 
@@ -104,11 +94,7 @@ Public Class seccion
 
     End Sub
 
-    ''' <summary>
-    ''' This item shows "Cuotas por Empresas y Fechas", so it opens the dues-by-company report even
-    ''' though its name says coordination.
-    ''' </summary>
-    Private Sub CuotasPorCoordinaciónYFechasToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles CuotasPorCoordinaciónYFechasToolStripMenuItem2.Click
+    Private Sub CuotasPorEmpresasYFechasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CuotasPorEmpresasYFechasToolStripMenuItem.Click
         CuotasXempresa.Show()
     End Sub
 
@@ -116,11 +102,7 @@ Public Class seccion
         RelacionCuotasP.Show()
     End Sub
 
-    ''' <summary>
-    ''' This item shows "Facturas por Empresas y Fechas" under "Informe Facturas", so it opens the
-    ''' invoices-by-company report.
-    ''' </summary>
-    Private Sub CuotasPorEmpresasYFechasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CuotasPorEmpresasYFechasToolStripMenuItem.Click
+    Private Sub FacturasPorEmpresasYFechasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FacturasPorEmpresasYFechasToolStripMenuItem.Click
         FacturasXEmpresa.Show()
     End Sub
 
@@ -132,10 +114,7 @@ Public Class seccion
         coordinaciones.Show()
     End Sub
 
-    ''' <summary>
-    ''' ToolStripMenuItem2 is "Alta Bancos" under the "Bancos" menu.
-    ''' </summary>
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub AltaBancosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AltaBancosToolStripMenuItem.Click
         Bancos.Show()
     End Sub
 End Class

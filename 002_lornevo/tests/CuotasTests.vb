@@ -61,8 +61,8 @@ Public Class CuotasTests
     <Fact>
     Public Sub ItsMenuOpensEditarCuotaAndPagarCuotas()
         Using ventana = DesdeMenu(Of lornevo.cuotas)("Nueva Cuota")
-            ventana.BUSCARFACTURASToolStripMenuItem.PerformClick()
-            ventana.IrASecciónToolStripMenuItem.PerformClick()
+            ventana.EditarOCancelarCuotasImpresasToolStripMenuItem.PerformClick()
+            ventana.PagarCuotasToolStripMenuItem.PerformClick()
             Application.OpenForms.OfType(Of lornevo.cuotased)().Single().Close()
             Application.OpenForms.OfType(Of lornevo.PagoCuota)().Single().Close()
         End Using

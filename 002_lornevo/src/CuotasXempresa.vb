@@ -66,7 +66,7 @@ Public Class CuotasXempresa
         da.Fill(ds, "datos")
 
         If ds.Tables("datos").Rows.Count > 0 Then
-            Txtidestatus.Text = CStr(ds.Tables("datos").Rows(0)(0).ToString)
+            Txtidestatus.Text = ds.Tables("datos").Rows(0)(0).ToString
         End If
     End Sub
 
@@ -106,7 +106,7 @@ Public Class CuotasXempresa
 
         ' An aggregate always returns one row, so this only guards the shape.
         If ds2.Tables("datos").Rows.Count > 0 Then
-            totalestxt.Text = CStr(ds2.Tables("datos").Rows(0)(0).ToString)
+            totalestxt.Text = ds2.Tables("datos").Rows(0)(0).ToString
         End If
 
     End Sub

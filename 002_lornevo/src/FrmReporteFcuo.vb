@@ -5,13 +5,13 @@ Public Class FrmReporteFcuo
     Public fechaInicial, fechaFinal As Date
 
     Private Sub FrmReporteFcuo_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim Rpt_2 As New ReporteCuotas
+        Dim informecuotas As New ReporteCuotas
 
-        Rpt_2.SetParameterValue("@fechaIni", fechaInicial)
-        Rpt_2.SetParameterValue("@fechaFin", fechaFinal)
+        informecuotas.SetParameterValue("@fechaIni", fechaInicial)
+        informecuotas.SetParameterValue("@fechaFin", fechaFinal)
 
-        CrystalReportViewer1.ReportSource = Rpt_2
-        AddHandler Disposed, Sub() Rpt_2.Dispose()
+        CrystalReportViewer1.ReportSource = informecuotas
+        AddHandler Disposed, Sub() informecuotas.Dispose()
     End Sub
 
 End Class

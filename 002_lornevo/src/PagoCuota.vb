@@ -228,10 +228,7 @@ Public Class PagoCuota
     Private Sub pagobox_CheckedChanged(sender As Object, e As EventArgs) Handles pagobox.CheckedChanged
 
         If pagobox.Checked() = True Then
-            Dim idestatus As String
-            Dim pagos As String = txttotales.Text
-            idestatus = "2"
-            Txtidestatus.Text = idestatus
+            Txtidestatus.Text = "2"
             cantidadtext.Text = txttotales.Text
         Else
             Txtidestatus.Text = 1
@@ -245,10 +242,7 @@ Public Class PagoCuota
     ''' </summary>
     Private Sub pendienteBox_CheckedChanged(sender As Object, e As EventArgs) Handles pendienteBox.CheckedChanged
         If pendienteBox.Checked() = True Then
-            Dim idestatus As String
-            Dim pagos As String = pendietetxt.Text
-            idestatus = "2"
-            Txtidestatus.Text = idestatus
+            Txtidestatus.Text = "2"
             cantidadtext.Text = pendietetxt.Text
         Else
             Txtidestatus.Text = 1
@@ -272,7 +266,7 @@ Public Class PagoCuota
         sql = "insert into dtpcuo (idcuota,banco, fechaPago,precio,nCheque) values 
 ('" & Txtidfac.Text.Replace("'", "''") & "','" & bancoText.Text.Replace("'", "''") & "','" & fechaP.Value.ToString("yyyy-MM-dd") & "','" & cantidadtext.Text.Replace("'", "''") & "','" & numchequetxt.Text.Replace("'", "''") & "')"
 
-        If CBool(cone.insertarfac(sql)) Then
+        If cone.insertarfac(sql) Then
             'LISTAR VALORES DE LOS DEPOSITOS'
             Dim dAdapter As New SqlDataAdapter("select  d.banco,d.fechaPago, d.precio,d.nCheque
                 from   dtpcuo d inner join [cuota]f
@@ -326,7 +320,7 @@ Public Class PagoCuota
                 & "cantidadletrac='" & CantidadletrasTextBox.Text.Replace("'", "''") & "'," _
                 & "idstatus='" & Txtidestatus.Text.Replace("'", "''") & "'," _
                 & "cuentacrocc='" & cuentacredito & "'"
-        If CBool(cone.Actualizar("cuota", ValoresAInsertar, "idcuota ='" & Txtidfac.Text.Replace("'", "''") & "'")) Then
+        If cone.Actualizar("cuota", ValoresAInsertar, "idcuota ='" & Txtidfac.Text.Replace("'", "''") & "'") Then
             MessageBox.Show("SE REALIZADO EL PAGO CORRECTAMENTE")
         Else
             MessageBox.Show("NO SE PUDO GENERAR EL PAGO")

@@ -259,11 +259,7 @@ Public Class Pagofac
     ''' </summary>
     Private Sub pagobox_CheckedChanged(sender As Object, e As EventArgs) Handles pagobox.CheckedChanged
         If pagobox.Checked = True Then
-            Dim estatu As String
-            Dim total As String
-            estatu = "2"
-            total = txttotales.Text
-            Txtidestatus.Text = estatu
+            Txtidestatus.Text = "2"
             cantidadtext.Text = txttotales.Text
 
         Else
@@ -284,11 +280,7 @@ Public Class Pagofac
     ''' </summary>
     Private Sub pendienteBox_CheckedChanged(sender As Object, e As EventArgs) Handles pendienteBox.CheckedChanged
         If pendienteBox.Checked = True Then
-            Dim estatu As String
-            Dim total As String
-            estatu = "2"
-            total = pendietetxt.Text
-            Txtidestatus.Text = estatu
+            Txtidestatus.Text = "2"
             cantidadtext.Text = pendietetxt.Text
 
         Else

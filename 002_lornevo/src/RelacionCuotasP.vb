@@ -144,12 +144,9 @@ Public Class RelacionCuotasP
     'Boton para imprimir un reporte de cuotas pagadas , por conveniencia de oficina
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' Only the date of each picker is taken, from its Value, so no culture reads it back.
-        Dim fechainicial1 As Date = Me.fechainitext.Value.Date
-        Dim fechafinal2 As Date = Me.fechafintext.Value.Date
-
         Dim form = New InformeCuotasP With {
-                .fechainicial = CDate(fechainicial1),
-                .fechafinal = CDate(fechafinal2)
+                .fechainicial = Me.fechainitext.Value.Date,
+                .fechafinal = Me.fechafintext.Value.Date
             }
         ' This is modal, so it returns only after the report window closes.
         form.ShowDialog()

@@ -54,9 +54,9 @@ Public Class RelacionFacturasP
         'Inicializamos la variable data
         data = New DataSet()
 
-        Dim l As New SqlConnection
-        l.ConnectionString = conexion
-        Dim adp As New SqlDataAdapter("select * from facturaPagadas ", l)
+        Dim cn As New SqlConnection
+        cn.ConnectionString = conexion
+        Dim adp As New SqlDataAdapter("select * from facturaPagadas ", cn)
 
         Dim con As New DataSet
         con.Tables.Add("facturaPagadas")
@@ -69,7 +69,7 @@ Public Class RelacionFacturasP
         ' An aggregate without GROUP BY always returns one row; with no rows SUM is NULL, so the
         ' label shows an empty string. Style 1 adds thousands separators, e.g. 1234567.5 gives
         ' $1,234,567.50.
-        Dim adp8 As New SqlDataAdapter("Select '$' + CONVERT(VARCHAR(40), CAST(SUM(precio) AS MONEY), 1) from facturaPagadas", l)
+        Dim adp8 As New SqlDataAdapter("Select '$' + CONVERT(VARCHAR(40), CAST(SUM(precio) AS MONEY), 1) from facturaPagadas", cn)
         adp8.Fill(ds8, "datos")
 
         If ds8.Tables("datos").Rows.Count > 0 Then
@@ -79,9 +79,9 @@ Public Class RelacionFacturasP
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        Dim l As New SqlConnection
+        Dim cn As New SqlConnection
         ' conexion is only assigned in Load, so this handler depends on Load having run first.
-        l.ConnectionString = conexion
+        cn.ConnectionString = conexion
         Dim can, fn As String
         ' The time of day is dropped and BETWEEN includes both ends; a start date after the end
         ' date returns no rows.
@@ -89,7 +89,7 @@ Public Class RelacionFacturasP
         fn = fechafintext.Value.ToString("yyyy-MM-dd")
         'Seleccionara todo lo que se quiera imprimir-----------------------------
         Dim adp As New SqlDataAdapter("select idfactura,banco,fechaPago,precio,nCheque,cuentacroc,razonsem,idcoordinacion from
-                                                facturaPagadas where fechaPago between @fechaini and @fechafin", l)
+                                                facturaPagadas where fechaPago between @fechaini and @fechafin", cn)
         adp.SelectCommand.Parameters.AddWithValue("@fechaini", can)
         adp.SelectCommand.Parameters.AddWithValue("@fechafin", fn)
 
@@ -101,7 +101,7 @@ Public Class RelacionFacturasP
 
         'mostrar total de lo limitado------------------------------------
         Dim ds8 As New DataSet
-        Dim adp8 As New SqlDataAdapter("Select '$' + CONVERT(VARCHAR(40), CAST(SUM(precio) AS MONEY), 1) from facturaPagadas where fechaPago between @fechaini and @fechafin", l)
+        Dim adp8 As New SqlDataAdapter("Select '$' + CONVERT(VARCHAR(40), CAST(SUM(precio) AS MONEY), 1) from facturaPagadas where fechaPago between @fechaini and @fechafin", cn)
         adp8.SelectCommand.Parameters.AddWithValue("@fechaini", can)
         adp8.SelectCommand.Parameters.AddWithValue("@fechafin", fn)
         adp8.Fill(ds8, "datos")
@@ -112,9 +112,9 @@ Public Class RelacionFacturasP
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim l As New SqlConnection
-        l.ConnectionString = conexion
-        Dim adp As New SqlDataAdapter("select * from facturaPagadas ", l)
+        Dim cn As New SqlConnection
+        cn.ConnectionString = conexion
+        Dim adp As New SqlDataAdapter("select * from facturaPagadas ", cn)
 
         Dim con As New DataSet
         con.Tables.Add("facturaPagadas")
@@ -123,7 +123,7 @@ Public Class RelacionFacturasP
 
         'mostrar el total de todo
         Dim ds8 As New DataSet
-        Dim adp8 As New SqlDataAdapter("Select '$' + CONVERT(VARCHAR(40), CAST(SUM(precio) AS MONEY), 1) from facturaPagadas", l)
+        Dim adp8 As New SqlDataAdapter("Select '$' + CONVERT(VARCHAR(40), CAST(SUM(precio) AS MONEY), 1) from facturaPagadas", cn)
         adp8.Fill(ds8, "datos")
 
         If ds8.Tables("datos").Rows.Count > 0 Then
@@ -133,11 +133,9 @@ Public Class RelacionFacturasP
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' The report receives only the date of each picker, from its Value.
-        Dim inepadron As Date = fechainitext.Value.Date
-        Dim finepadron As Date = fechafintext.Value.Date
         Dim fc As New InformeFacturasP
-        fc.fechainicial = inepadron
-        fc.fechafinal = finepadron
+        fc.fechainicial = fechainitext.Value.Date
+        fc.fechafinal = fechafintext.Value.Date
 
         ' Modal, so this form waits until the report window closes.
         fc.ShowDialog()

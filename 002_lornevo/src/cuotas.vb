@@ -128,9 +128,9 @@ Public Class cuotas
         ' The current description and price are written back to conseptosc for that concept id.
         ' The grid row below is added whether or not this update succeeded.
         If EjecutarComando(actualizar,
-                           New SqlParameter("@descripcion", CObj(txtdescrip.Text)),
-                           New SqlParameter("@precio", CObj(txtprecio.Text)),
-                           New SqlParameter("@idconseptos", CObj(txtconceptos.Text))) Then
+                           New SqlParameter("@descripcion", txtdescrip.Text),
+                           New SqlParameter("@precio", txtprecio.Text),
+                           New SqlParameter("@idconseptos", txtconceptos.Text)) Then
             Dim dc As New DataSet
         Else
             MessageBox.Show("error al cancelar factura")
@@ -284,13 +284,13 @@ Public Class cuotas
 "(@idempresa,@idcoordinacion,@fechac,@totalc,@cantidadletrac,@idstatus,@cuentacrocc)"
 
             If EjecutarComando(insertarfact,
-                               New SqlParameter("@idempresa", CObj(txtempresa.Text)),
-                               New SqlParameter("@idcoordinacion", CObj(txtidcoor.Text)),
-                               New SqlParameter("@fechac", CObj(txtfexha.Value.ToString("yyyy-MM-dd"))),
-                               New SqlParameter("@totalc", CObj(txttotales.Text)),
-                               New SqlParameter("@cantidadletrac", CObj(CantidadletrasTextBox.Text)),
-                               New SqlParameter("@idstatus", CObj(Txtidestatus.Text)),
-                               New SqlParameter("@cuentacrocc", CObj(cuentacro))) Then
+                               New SqlParameter("@idempresa", txtempresa.Text),
+                               New SqlParameter("@idcoordinacion", txtidcoor.Text),
+                               New SqlParameter("@fechac", txtfexha.Value.ToString("yyyy-MM-dd")),
+                               New SqlParameter("@totalc", txttotales.Text),
+                               New SqlParameter("@cantidadletrac", CantidadletrasTextBox.Text),
+                               New SqlParameter("@idstatus", Txtidestatus.Text),
+                               New SqlParameter("@cuentacrocc", cuentacro)) Then
 
                 MessageBox.Show("Se ha Generado un Numero de Folio de la Cuota")
             cmdb.Connection = cn

@@ -12,8 +12,7 @@ Public Class cuotased
     Private cone As New propiedades
 
     Private Sub cuotased_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim cultureInfo2 = New CultureInfo("es-MX")
-        System.Threading.Thread.CurrentThread.CurrentCulture = cultureInfo2
+        System.Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("es-MX")
 
 
         cone.conectar()
@@ -273,22 +272,18 @@ Public Class cuotased
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim num1 As Integer
-        Dim num As String
-        num = Txtidfac.Text
-        If Not Integer.TryParse(num, num1) Then Exit Sub
+        Dim idcuota As Integer
+        If Not Integer.TryParse(Txtidfac.Text, idcuota) Then Exit Sub
         Dim rep As New frmreporCuotas
-        rep.idcuotas = num1
+        rep.idcuotas = idcuota
         rep.ShowDialog()
         rep.Dispose()
 
     End Sub
 
     Private Sub CancelarBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CancelarBox1.CheckedChanged
-        Dim cancel As String
         If (CancelarBox1.Checked) Then
-            cancel = "1003"
-            Txtidestatus.Text = cancel
+            Txtidestatus.Text = "1003"
         Else
             Txtidestatus.Text = 1
         End If

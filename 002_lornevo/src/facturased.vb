@@ -478,9 +478,7 @@ facturas where idfacturas =@idfac and idstatus = 1", conn)
     ''' </summary>
     Private Sub CancelarBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CancelarBox1.CheckedChanged
         If CancelarBox1.Checked = True Then
-            Dim cancela1 As String = "1003"
-
-            Txtidestatus.Text = cancela1
+            Txtidestatus.Text = "1003"
         Else
             Txtidestatus.Text = 1
 

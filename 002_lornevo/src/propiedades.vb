@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 
 Public Class propiedades
-    Public a As New SqlConnection("Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True")
+    Public cn As New SqlConnection("Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True")
     Dim cmb As SqlCommandBuilder
     Public ds As New DataSet, da As SqlDataAdapter, comando As SqlClient.SqlCommand
 
@@ -9,35 +9,35 @@ Public Class propiedades
 
         Try
 
-            a.Open()
+            cn.Open()
         Catch ex As Exception
             MessageBox.Show("error")
         Finally
-            a.Close()
+            cn.Close()
         End Try
 
     End Sub
 
     Sub desconectar()
-        a.Close()
+        cn.Close()
     End Sub
 
     Sub Consulta(sql As String, tabla As String)
         ds.Tables.Clear()
-        da = New SqlDataAdapter(sql, a)
+        da = New SqlDataAdapter(sql, cn)
         cmb = New SqlCommandBuilder(da)
         da.Fill(ds, tabla)
     End Sub
 
     Function insertarfac(sql As String, ParamArray parametros() As SqlParameter)
-        a.Open()
-        comando = New SqlClient.SqlCommand(sql, a)
+        cn.Open()
+        comando = New SqlClient.SqlCommand(sql, cn)
         comando.Parameters.AddRange(parametros)
         Dim temp As Integer
         Try
             temp = comando.ExecuteNonQuery()
         Finally
-            a.Close()
+            cn.Close()
         End Try
         If temp > 0 Then
             insertarfac = True
@@ -48,16 +48,16 @@ Public Class propiedades
 
 
     Function Actualizar(tabla As String, campos As String, condicion As String, ParamArray parametros() As SqlParameter)
-        a.Open()
+        cn.Open()
         Dim sql As String
         sql = "update " + tabla + " set " + campos + " where " + condicion
-        comando = New SqlClient.SqlCommand(sql, a)
+        comando = New SqlClient.SqlCommand(sql, cn)
         comando.Parameters.AddRange(parametros)
         Dim temp As Integer
         Try
             temp = comando.ExecuteNonQuery()
         Finally
-            a.Close()
+            cn.Close()
         End Try
         If temp > 0 Then
             Actualizar = True
@@ -68,15 +68,15 @@ Public Class propiedades
     End Function
 
     Function Eliminar(tabla, condicion)
-        a.Open()
+        cn.Open()
         Dim sql As String
         sql = "delete from " + tabla + " where " + condicion
-        comando = New SqlClient.SqlCommand(sql, a)
+        comando = New SqlClient.SqlCommand(sql, cn)
         Dim temp As Integer
         Try
             temp = comando.ExecuteNonQuery()
         Finally
-            a.Close()
+            cn.Close()
         End Try
         If temp > 0 Then
             Eliminar = True

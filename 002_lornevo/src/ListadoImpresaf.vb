@@ -64,16 +64,16 @@ Public Class ListadoImpresaf
         CXN.ConnectionString = conexion
         ' Only the date is sent, as yyyy-MM-dd, so the text does not depend on the es-MX culture
         ' set at load. BETWEEN includes both the start and end dates.
-        Dim fech As String = fechainitext.Value.ToString("yyyy-MM-dd")
-        Dim fc As String = fechafintext.Value.ToString("yyyy-MM-dd")
+        Dim fechaini As String = fechainitext.Value.ToString("yyyy-MM-dd")
+        Dim fechafin As String = fechafintext.Value.ToString("yyyy-MM-dd")
 
         Dim cmd As New SqlDataAdapter("select f.idfacturas, f.fecha,f.total,f.cantidadletra,f.cuentacroc, e.razonsem,e.rfc,es.nomstatus
                     from facturas f inner join [empresa] e 
                     on e.idempresa=f.idempresa inner join estatus es 
                     on es.idstatus=f.idstatus where e.razonsem = @razon and es.idstatus=1 and f.fecha between @fechaini and @fechafin", CXN)
         cmd.SelectCommand.Parameters.AddWithValue("@razon", Txtnombre.Text)
-        cmd.SelectCommand.Parameters.AddWithValue("@fechaini", fech)
-        cmd.SelectCommand.Parameters.AddWithValue("@fechafin", fc)
+        cmd.SelectCommand.Parameters.AddWithValue("@fechaini", fechaini)
+        cmd.SelectCommand.Parameters.AddWithValue("@fechafin", fechafin)
 
         Dim DS As New DataSet
         DS.Tables.Add("facturas")

@@ -226,21 +226,21 @@ Public Class Pagofac
 
         End If
 
-        Dim DEPTOleng As Double
+        Dim resta As Double
 
-        DEPTOleng = 0
+        resta = 0
 
-        Dim totaldouble As Double
-        Dim namedou As Double
+        Dim totalt As Double
+        Dim totalr As Double
         If txttotales.Text <> "" Then
 
             ' Worked example: "$5,000.00" minus "$1,500.00" gives 3500, shown as "$3,500.00".
-            totaldouble = txttotales.Text
-            If totaldepText.Text <> "" Then namedou = totaldepText.Text
+            totalt = txttotales.Text
+            If totaldepText.Text <> "" Then totalr = totaldepText.Text
 
-            DEPTOleng = totaldouble - namedou
+            resta = totalt - totalr
 
-            pendietetxt.Text = Format(DEPTOleng, "$#,###,##0.00")
+            pendietetxt.Text = Format(resta, "$#,###,##0.00")
         Else
             ' With no total, the pending balance shows 0; with no deposits, it is the whole total.
             pendietetxt.Text = 0
@@ -358,20 +358,20 @@ Public Class Pagofac
 
         End If
 
-        Dim DEPTOleng As Double
+        Dim resta As Double
 
-        DEPTOleng = 0
+        resta = 0
 
-        Dim totaldouble As Double
-        Dim namedou As Double
+        Dim totalt As Double
+        Dim totalr As Double
         If txttotales.Text <> "" And totaldepText.Text <> "" Then
 
-            totaldouble = txttotales.Text
-            namedou = totaldepText.Text
+            totalt = txttotales.Text
+            totalr = totaldepText.Text
 
-            DEPTOleng = totaldouble - namedou
+            resta = totalt - totalr
 
-            pendietetxt.Text = Format(DEPTOleng, "$#,###,##0.00")
+            pendietetxt.Text = Format(resta, "$#,###,##0.00")
 
         End If
         ' The comparison is numeric, so "$0.00" counts as zero and moves the invoice to status 2.

@@ -82,16 +82,16 @@ Public Class RelacionFacturasP
         Dim cn As New SqlConnection
         ' conexion is only assigned in Load, so this handler depends on Load having run first.
         cn.ConnectionString = conexion
-        Dim can, fn As String
+        Dim fechaini, fechafin As String
         ' The time of day is dropped and BETWEEN includes both ends; a start date after the end
         ' date returns no rows.
-        can = fechainitext.Value.ToString("yyyy-MM-dd")
-        fn = fechafintext.Value.ToString("yyyy-MM-dd")
+        fechaini = fechainitext.Value.ToString("yyyy-MM-dd")
+        fechafin = fechafintext.Value.ToString("yyyy-MM-dd")
         'Seleccionara todo lo que se quiera imprimir-----------------------------
         Dim adp As New SqlDataAdapter("select idfactura,banco,fechaPago,precio,nCheque,cuentacroc,razonsem,idcoordinacion from
                                                 facturaPagadas where fechaPago between @fechaini and @fechafin", cn)
-        adp.SelectCommand.Parameters.AddWithValue("@fechaini", can)
-        adp.SelectCommand.Parameters.AddWithValue("@fechafin", fn)
+        adp.SelectCommand.Parameters.AddWithValue("@fechaini", fechaini)
+        adp.SelectCommand.Parameters.AddWithValue("@fechafin", fechafin)
 
         'Incio del codigo--------------------------------------------------------
         Dim con As New DataSet 'Llamar datatable 
@@ -102,8 +102,8 @@ Public Class RelacionFacturasP
         'mostrar total de lo limitado------------------------------------
         Dim ds8 As New DataSet
         Dim adp8 As New SqlDataAdapter("Select '$' + CONVERT(VARCHAR(40), CAST(SUM(precio) AS MONEY), 1) from facturaPagadas where fechaPago between @fechaini and @fechafin", cn)
-        adp8.SelectCommand.Parameters.AddWithValue("@fechaini", can)
-        adp8.SelectCommand.Parameters.AddWithValue("@fechafin", fn)
+        adp8.SelectCommand.Parameters.AddWithValue("@fechaini", fechaini)
+        adp8.SelectCommand.Parameters.AddWithValue("@fechafin", fechafin)
         adp8.Fill(ds8, "datos")
 
         If ds8.Tables("datos").Rows.Count > 0 Then

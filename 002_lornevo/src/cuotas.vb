@@ -421,14 +421,14 @@ Public Class cuotas
 
     Private Sub btnimpresion_Click(sender As Object, e As EventArgs) Handles btnimpresion.Click
 
-        Dim newint As Integer
+        Dim idcuota As Integer
 
         ' Txtidfac is empty until FACTURAR has saved a cuota; until then nothing is printed.
-        If Not Integer.TryParse(Txtidfac.Text, newint) Then Exit Sub
+        If Not Integer.TryParse(Txtidfac.Text, idcuota) Then Exit Sub
 
-        Dim newcn As New frmreporCuotas With {.idcuotas = newint}
-        newcn.ShowDialog()
-        newcn.Dispose()
+        Dim rep As New frmreporCuotas With {.idcuotas = idcuota}
+        rep.ShowDialog()
+        rep.Dispose()
     End Sub
 
     Private Sub ArchivoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArchivoToolStripMenuItem.Click

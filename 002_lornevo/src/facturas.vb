@@ -166,9 +166,9 @@ Public Class facturas
 
     Private Sub btnimpresion_Click(sender As Object, e As EventArgs) Handles btnimpresion.Click
         Dim myform As New frmreporFacturas()
-        Dim varfa As Integer
-        If Not Integer.TryParse(Txtidfac.Text, varfa) Then Exit Sub
-        myform.idrfacturas = varfa
+        Dim idfactura As Integer
+        If Not Integer.TryParse(Txtidfac.Text, idfactura) Then Exit Sub
+        myform.idrfacturas = idfactura
         myform.ShowDialog()
         myform.Dispose()
     End Sub

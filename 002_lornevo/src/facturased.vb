@@ -547,9 +547,9 @@ facturas where idfacturas =@idfac and idstatus = 1", conn)
     ''' </summary>
     Private Sub Button2_Click_2(sender As Object, e As EventArgs) Handles Button2.Click
         Dim myform As New frmreporFacturas()
-        Dim varfa As Integer
-        If Not Integer.TryParse(Txtidfac.Text, varfa) Then Exit Sub
-        myform.idrfacturas = varfa
+        Dim idfactura As Integer
+        If Not Integer.TryParse(Txtidfac.Text, idfactura) Then Exit Sub
+        myform.idrfacturas = idfactura
         myform.ShowDialog()
         myform.Dispose()
 

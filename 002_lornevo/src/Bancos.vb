@@ -8,7 +8,7 @@ Public Class Bancos
     Dim data As DataSet
     Public miReporte As Object
     Dim cone As New propiedades
-    Private Sub Bancos1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Bancos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Sets Mexican Spanish formatting for numbers and dates on this thread.
         Thread.CurrentThread.CurrentCulture = New CultureInfo("es-MX")
         conexion = "Data Source=localhost;Initial Catalog=facturasc;Integrated Security=True"
@@ -35,7 +35,7 @@ Public Class Bancos
         DataGridView1.DataSource = ds.Tables("bancos")
     End Sub
 
-    Private Sub idconceptotex_SelectedIndexChanged(sender As Object, e As EventArgs) Handles idbancotext.SelectedIndexChanged
+    Private Sub idbancotext_SelectedIndexChanged(sender As Object, e As EventArgs) Handles idbancotext.SelectedIndexChanged
 
     End Sub
 
@@ -90,14 +90,14 @@ Public Class Bancos
         Dim ds1 As New DataSet()
         Dim adpt As New SqlDataAdapter("select * from bancos", conection)
 
-        Dim campos, tabla As String
-        tabla = "banco ='" + descBox2.Text.Replace("'", "''") + "'"
+        Dim campos As String
+        campos = "banco ='" + descBox2.Text.Replace("'", "''") + "'"
         Dim idbanco As Integer
         ' If the text is not a whole number, TryParse leaves idbanco at 0 and the condition
         ' becomes "idbanco =0".
         Integer.TryParse(idbancotext.Text, idbanco)
 
-        If cone.Actualizar("bancos", tabla, "idbanco =" & idbanco) Then
+        If cone.Actualizar("bancos", campos, "idbanco =" & idbanco) Then
             Dim ds As New DataSet()
             ds.Tables.Add("bancos")
             adpt.Fill(ds.Tables("bancos"))

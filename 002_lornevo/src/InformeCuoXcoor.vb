@@ -12,7 +12,7 @@ Public Class InformeCuoXcoor
     Dim data As DataSet
     Public miReporte As Object
     Dim cone As New propiedades()
-    Private Sub InformeFacXcoor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub InformeCuoXcoor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Set before any data is bound so the C2 format of the TOTAL column shows currency in the
         ' es-MX style.
         Thread.CurrentThread.CurrentCulture = New CultureInfo("es-MX")
@@ -71,7 +71,7 @@ Public Class InformeCuoXcoor
     ''' Keeps the hidden Txtidestatus holding the id of the chosen status, which is what Button1
     ''' filters on. If no row matches, the previous id stays.
     ''' </summary>
-    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbostatus.SelectedIndexChanged
+    Private Sub cbostatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbostatus.SelectedIndexChanged
         Dim CN As New SqlConnection
 
         CN.ConnectionString = conexion
@@ -153,7 +153,7 @@ Public Class InformeCuoXcoor
 
     End Sub
 
-    Private Sub Label6_Click(sender As Object, e As EventArgs) Handles totalestxt.Click
+    Private Sub totalestxt_Click(sender As Object, e As EventArgs) Handles totalestxt.Click
 
     End Sub
 

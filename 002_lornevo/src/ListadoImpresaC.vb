@@ -21,7 +21,7 @@ Public Class ListadoImpresaC
         Me.Close()
     End Sub
     Dim cone As New propiedades
-    Private Sub ListadoCuota_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ListadoImpresaC_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Applies to the whole UI thread, so later forms use it too; C2 then shows 1234.5 as
         ' $1,234.50.
         Thread.CurrentThread.CurrentCulture = New CultureInfo("es-MX")

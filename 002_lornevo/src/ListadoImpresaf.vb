@@ -18,7 +18,7 @@ Public Class ListadoImpresaf
     End Sub
 
 
-    Private Sub ListadoImpresa_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ListadoImpresaf_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The TOTAL column's "C2" format uses this culture for its currency symbol and separators.
         Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("es-MX")
 

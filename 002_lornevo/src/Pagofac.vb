@@ -19,7 +19,7 @@ Public Class Pagofac
     ''' <summary>
     ''' Loads the lookup lists for companies, delegations, statuses and banks.
     ''' </summary>
-    Private Sub Pagosfac_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Pagofac_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The string-to-Double conversions below read '$'-prefixed, comma-grouped text with the
         ' current culture, so this setting decides how ',' and '.' are read in those amounts.
         System.Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("es-MX")

@@ -38,7 +38,7 @@ Public Class facturased
     End Sub
 
 
-    Private Sub facturas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub facturased_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Set first so that every later format runs under es-MX. For example, 1234.5 with
         ' "$#,##0.00" or C2 gives "$1,234.50".
@@ -218,7 +218,7 @@ Public Class facturased
 
     End Sub
 
-    Private Sub txtidcoor_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txtnombrecor.SelectedIndexChanged
+    Private Sub txtnombrecor_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txtnombrecor.SelectedIndexChanged
 
     End Sub
 

@@ -56,13 +56,9 @@ Public Class ListadoFacP
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim conBase As New SqlConnection
         conBase.ConnectionString = conexion
-        Dim fechaIni As New Date()
-        Dim fechaFin As New Date()
-        fechaIni = fechainitext.Value
-        fechaFin = fechafintext.Value
         ' Only the date part is sent, and BETWEEN includes both ends of the range.
-        Dim fechaInip As String = fechaIni.ToString("yyyy-MM-dd")
-        Dim fechaFinp As String = fechaFin.ToString("yyyy-MM-dd")
+        Dim fechaini As String = fechainitext.Value.ToString("yyyy-MM-dd")
+        Dim fechafin As String = fechafintext.Value.ToString("yyyy-MM-dd")
 
         Dim AdapterBasesC As New SqlDataAdapter("SELECT a.idfacturas, a.fecha, a.total, a.cuentacroc,c.razonsem,c.rfc, d.nomstatus, e.nombrec
                            FROM   dbo.facturas AS a INNER JOIN
@@ -73,8 +69,8 @@ Public Class ListadoFacP
         ' Txtnombre.Text is compared for an exact match with razonsem, so text typed but not
         ' picked from the list must match a company name exactly.
         AdapterBasesC.SelectCommand.Parameters.AddWithValue("@razonsem", Txtnombre.Text)
-        AdapterBasesC.SelectCommand.Parameters.AddWithValue("@fechaIni", fechaInip)
-        AdapterBasesC.SelectCommand.Parameters.AddWithValue("@fechaFin", fechaFinp)
+        AdapterBasesC.SelectCommand.Parameters.AddWithValue("@fechaIni", fechaini)
+        AdapterBasesC.SelectCommand.Parameters.AddWithValue("@fechaFin", fechafin)
 
         Dim conjuntoDatos As New DataSet
         conjuntoDatos.Tables.Add("facturas")
